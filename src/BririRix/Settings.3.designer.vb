@@ -1,0 +1,80 @@
+Namespace BririRix
+Partial Class Settings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents txtPop3ForwardEmail3 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3SaveEmails3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3Unread3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3ForwardMessage3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3DeleteMessage3 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtpop3Port3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Server3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Password3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3UserName3 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3Enabled3 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtPop3Seconds3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3Incoming3 As System.Windows.Forms.TextBox
+    Friend WithEvents btnIncoming3 As System.Windows.Forms.Button
+    Friend WithEvents txtPop3ForwardEmail4 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3SaveEmails4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3Unread4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3ForwardMessage4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3DeleteMessage4 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtpop3Port4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Server4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Password4 As System.Windows.Forms.TextBox
+    Friend WithEvents btnIncoming4 As System.Windows.Forms.Button
+    Friend WithEvents txtpop3UserName4 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3Enabled4 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtPop3Seconds4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3Incoming4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3ForwardEmail5 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3SaveEmails5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3Unread5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3ForwardMessage5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3DeleteMessage5 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtpop3Port5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Server5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Password5 As System.Windows.Forms.TextBox
+    Friend WithEvents btnIncoming5 As System.Windows.Forms.Button
+    Friend WithEvents txtpop3UserName5 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3Enabled5 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtPop3Seconds5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3Incoming5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3ForwardEmail6 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3SaveEmails6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3Unread6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3ForwardMessage6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3DeleteMessage6 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtpop3Port6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Server6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Password6 As System.Windows.Forms.TextBox
+    Friend WithEvents btnIncoming6 As System.Windows.Forms.Button
+    Friend WithEvents txtpop3UserName6 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3Enabled6 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtPop3Seconds6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3Incoming6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3ForwardEmail7 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3SaveEmails7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3Unread7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3ForwardMessage7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chckPop3DeleteMessage7 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtpop3Port7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Server7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtpop3Password7 As System.Windows.Forms.TextBox
+    Friend WithEvents btnIncoming7 As System.Windows.Forms.Button
+    Friend WithEvents txtpop3UserName7 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3Enabled7 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtPop3Seconds7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3Incoming7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPop3ForwardEmail8 As System.Windows.Forms.TextBox
+    Friend WithEvents chckPop3SaveEmails8 As System.Windows.Forms.CheckBox
+
+End Class
+End Namespace

@@ -1,0 +1,541 @@
+Option Strict Off
+Option Explicit On
+
+Namespace _PrisaFen_Emailer
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Sends outgoing mail for SMTP account 5 and then rearms smtpTimer5. Sendmail6 to Sendmail10
+    ''' repeat this for their own numbers.
+    ''' </summary>
+    Private Sub Sendmail5()
+
+
+        Try
+
+            ' This call is inside the Try, and enablebuttons runs after the Catch, so the buttons
+            ' come back after a failed send too.
+            disablebuttons()
+
+            ' Pushes this timer's next tick about 11.6 days out (1,000,000,000 ms) so it cannot
+            ' come due again while the send below is still running. The configured interval is
+            ' restored after the Try.
+            smtpTimer5.Interval = 1000000000
+
+            ' The last argument is this account's number as text. Every setting passed here comes
+            ' from the Settings controls with the same numeric suffix.
+            sendthemail(My.Forms.Settings.txtSMTPOutgoing5.Text, My.Forms.Settings.txtSMTPError5.Text, My.Forms.Settings.txtSMTPUsername5.Text, My.Forms.Settings.txtSMTPPassword5.Text, My.Forms.Settings.txtSMTPServer5.Text, My.Forms.Settings.txtSMTPPort5.Text, My.Forms.Settings.chckSMTPDeleteFile5.Checked, My.Forms.Settings.chckSMTPSaveEmails5.Checked, "5")
+
+        Catch ex As Exception
+
+            ' Exceptions are only logged, never rethrown, so one failing account still gets its
+            ' timer rearmed below.
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            ' Repaints now because the UI thread stays busy until this method returns.
+            txtstring.Refresh()
+
+            ' Moving the caret to the end and scrolling keeps the newest log line in view.
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        ' Runs whether or not the send failed, because the Catch above handles every exception.
+        ' Setting Interval after enabling restarts the countdown from the configured value rather
+        ' than the long one.
+        smtpTimer5.Enabled = True
+
+        ' Converts seconds from the settings box to milliseconds, e.g. "30" gives 30,000. CInt
+        ' rounds halves to even, so "2.5" gives 2. Text that is not a number throws here, and
+        ' values above 2,147,483 overflow the Integer multiply. Timer.Interval rejects a result of
+        ' 0 or less.
+        smtpTimer5.Interval = CInt(My.Forms.Settings.txtSMTPSeconds5.Text) * 1000
+
+        ' Called last so the buttons return only once this account's timer has been rearmed.
+        enablebuttons()
+
+
+
+    End Sub
+
+    Private Sub Sendmail6()
+
+
+        Try
+
+            disablebuttons()
+
+            ' Same long interval as in Sendmail5, so this timer stays quiet during the send.
+            smtpTimer6.Interval = 1000000000
+
+            sendthemail(My.Forms.Settings.txtSMTPOutgoing6.Text, My.Forms.Settings.txtSMTPError6.Text, My.Forms.Settings.txtSMTPUsername6.Text, My.Forms.Settings.txtSMTPPassword6.Text, My.Forms.Settings.txtSMTPServer6.Text, My.Forms.Settings.txtSMTPPort6.Text, My.Forms.Settings.chckSMTPDeleteFile6.Checked, My.Forms.Settings.chckSMTPSaveEmails6.Checked, "6")
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        smtpTimer6.Enabled = True
+
+        ' Seconds times 1000, e.g. "45" gives 45,000 ms.
+        smtpTimer6.Interval = CInt(My.Forms.Settings.txtSMTPSeconds6.Text) * 1000
+
+        enablebuttons()
+
+
+
+    End Sub
+
+    Private Sub Sendmail7()
+
+
+        Try
+
+            disablebuttons()
+
+            smtpTimer7.Interval = 1000000000
+
+            sendthemail(My.Forms.Settings.txtSMTPOutgoing7.Text, My.Forms.Settings.txtSMTPError7.Text, My.Forms.Settings.txtSMTPUsername7.Text, My.Forms.Settings.txtSMTPPassword7.Text, My.Forms.Settings.txtSMTPServer7.Text, My.Forms.Settings.txtSMTPPort7.Text, My.Forms.Settings.chckSMTPDeleteFile7.Checked, My.Forms.Settings.chckSMTPSaveEmails7.Checked, "7")
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        smtpTimer7.Enabled = True
+
+        smtpTimer7.Interval = CInt(My.Forms.Settings.txtSMTPSeconds7.Text) * 1000
+
+        enablebuttons()
+
+
+
+    End Sub
+
+    Private Sub Sendmail8()
+
+
+        Try
+
+            disablebuttons()
+
+            smtpTimer8.Interval = 1000000000
+
+            sendthemail(My.Forms.Settings.txtSMTPOutgoing8.Text, My.Forms.Settings.txtSMTPError8.Text, My.Forms.Settings.txtSMTPUsername8.Text, My.Forms.Settings.txtSMTPPassword8.Text, My.Forms.Settings.txtSMTPServer8.Text, My.Forms.Settings.txtSMTPPort8.Text, My.Forms.Settings.chckSMTPDeleteFile8.Checked, My.Forms.Settings.chckSMTPSaveEmails8.Checked, "8")
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        smtpTimer8.Enabled = True
+
+        smtpTimer8.Interval = CInt(My.Forms.Settings.txtSMTPSeconds8.Text) * 1000
+
+        enablebuttons()
+
+
+
+    End Sub
+
+    Private Sub Sendmail9()
+
+
+        Try
+
+            disablebuttons()
+
+            smtpTimer9.Interval = 1000000000
+
+            sendthemail(My.Forms.Settings.txtSMTPOutgoing9.Text, My.Forms.Settings.txtSMTPError9.Text, My.Forms.Settings.txtSMTPUsername9.Text, My.Forms.Settings.txtSMTPPassword9.Text, My.Forms.Settings.txtSMTPServer9.Text, My.Forms.Settings.txtSMTPPort9.Text, My.Forms.Settings.chckSMTPDeleteFile9.Checked, My.Forms.Settings.chckSMTPSaveEmails9.Checked, "9")
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        smtpTimer9.Enabled = True
+
+        smtpTimer9.Interval = CInt(My.Forms.Settings.txtSMTPSeconds9.Text) * 1000
+
+        enablebuttons()
+
+
+
+    End Sub
+
+    Private Sub Sendmail10()
+
+
+        Try
+
+            disablebuttons()
+
+            smtpTimer10.Interval = 1000000000
+
+            sendthemail(My.Forms.Settings.txtSMTPOutgoing10.Text, My.Forms.Settings.txtSMTPError10.Text, My.Forms.Settings.txtSMTPUsername10.Text, My.Forms.Settings.txtSMTPPassword10.Text, My.Forms.Settings.txtSMTPServer10.Text, My.Forms.Settings.txtSMTPPort10.Text, My.Forms.Settings.chckSMTPDeleteFile10.Checked, My.Forms.Settings.chckSMTPSaveEmails10.Checked, "10")
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        smtpTimer10.Enabled = True
+
+        smtpTimer10.Interval = CInt(My.Forms.Settings.txtSMTPSeconds10.Text) * 1000
+
+        enablebuttons()
+
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Checks POP3 mailbox 2 and then rearms pop3Timer2. checkmail3 to checkmail9 repeat this for
+    ''' their own numbers.
+    ''' </summary>
+    Private Sub checkmail2()
+
+        Try
+
+            disablebuttons()
+
+            ' Same long interval as the SMTP methods, so this mailbox's timer cannot come due
+            ' during the check.
+            pop3Timer2.Interval = 1000000000
+
+
+            ' Logged before connecting, so an error that follows in the log can be tied to this
+            ' mailbox.
+            txtstring.Text = txtstring.Text & "Checking for email POP3 (2)....." & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+
+            ' Forwarding uses the SMTP username, password, server and port with the same number as
+            ' this POP3 box, so POP3 account N depends on SMTP account N's settings.
+            checkthemail(My.Forms.Settings.txtpop3UserName2.Text, My.Forms.Settings.txtpop3Password2.Text, My.Forms.Settings.txtpop3Server2.Text, My.Forms.Settings.txtpop3Port2.Text, My.Forms.Settings.chckPop3ForwardMessage2.Checked, My.Forms.Settings.txtPop3ForwardEmail2.Text, My.Forms.Settings.chckPop3Unread2.Checked, My.Forms.Settings.txtPop3Incoming2.Text, My.Forms.Settings.chckPop3SaveEmails2.Checked, My.Forms.Settings.txtSMTPUsername2.Text, My.Forms.Settings.txtSMTPPassword2.Text, My.Forms.Settings.txtSMTPServer2.Text, My.Forms.Settings.txtSMTPPort2.Text, My.Forms.Settings.chckPop3DeleteMessage2.Checked)
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        ' Rearms after the check, whether it succeeded or was caught and logged.
+        pop3Timer2.Enabled = True
+
+        ' Same seconds-to-milliseconds rule as the SMTP methods: "60" gives 60,000. Text that is
+        ' not a number throws here, and a result of 0 or less is rejected.
+        pop3Timer2.Interval = CInt(My.Forms.Settings.txtPop3Seconds2.Text) * 1000
+
+        enablebuttons()
+
+    End Sub
+
+    Private Sub checkmail3()
+
+        Try
+
+            disablebuttons()
+
+            pop3Timer3.Interval = 1000000000
+
+            txtstring.Text = txtstring.Text & "Checking for email POP3 (3)....." & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+
+            ' Forwarding for mailbox 3 uses SMTP account 3's settings.
+            checkthemail(My.Forms.Settings.txtpop3UserName3.Text, My.Forms.Settings.txtpop3Password3.Text, My.Forms.Settings.txtpop3Server3.Text, My.Forms.Settings.txtpop3Port3.Text, My.Forms.Settings.chckPop3ForwardMessage3.Checked, My.Forms.Settings.txtPop3ForwardEmail3.Text, My.Forms.Settings.chckPop3Unread3.Checked, My.Forms.Settings.txtPop3Incoming3.Text, My.Forms.Settings.chckPop3SaveEmails3.Checked, My.Forms.Settings.txtSMTPUsername3.Text, My.Forms.Settings.txtSMTPPassword3.Text, My.Forms.Settings.txtSMTPServer3.Text, My.Forms.Settings.txtSMTPPort3.Text, My.Forms.Settings.chckPop3DeleteMessage3.Checked)
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        pop3Timer3.Enabled = True
+
+        pop3Timer3.Interval = CInt(My.Forms.Settings.txtPop3Seconds3.Text) * 1000
+
+        enablebuttons()
+
+    End Sub
+
+    Private Sub checkmail4()
+
+        Try
+
+            disablebuttons()
+
+            pop3Timer4.Interval = 1000000000
+
+            txtstring.Text = txtstring.Text & "Checking for email POP3 (4)....." & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+
+            ' Forwarding for mailbox 4 uses SMTP account 4's settings.
+            checkthemail(My.Forms.Settings.txtpop3UserName4.Text, My.Forms.Settings.txtpop3Password4.Text, My.Forms.Settings.txtpop3Server4.Text, My.Forms.Settings.txtpop3Port4.Text, My.Forms.Settings.chckPop3ForwardMessage4.Checked, My.Forms.Settings.txtPop3ForwardEmail4.Text, My.Forms.Settings.chckPop3Unread4.Checked, My.Forms.Settings.txtPop3Incoming4.Text, My.Forms.Settings.chckPop3SaveEmails4.Checked, My.Forms.Settings.txtSMTPUsername4.Text, My.Forms.Settings.txtSMTPPassword4.Text, My.Forms.Settings.txtSMTPServer4.Text, My.Forms.Settings.txtSMTPPort4.Text, My.Forms.Settings.chckPop3DeleteMessage4.Checked)
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        pop3Timer4.Enabled = True
+
+        pop3Timer4.Interval = CInt(My.Forms.Settings.txtPop3Seconds4.Text) * 1000
+
+        enablebuttons()
+
+    End Sub
+
+    Private Sub checkmail5()
+
+        Try
+
+            disablebuttons()
+
+            pop3Timer5.Interval = 1000000000
+
+            txtstring.Text = txtstring.Text & "Checking for email POP3 (5)....." & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+
+            ' Forwarding for mailbox 5 uses SMTP account 5's settings, the same account Sendmail5
+            ' sends from.
+            checkthemail(My.Forms.Settings.txtpop3UserName5.Text, My.Forms.Settings.txtpop3Password5.Text, My.Forms.Settings.txtpop3Server5.Text, My.Forms.Settings.txtpop3Port5.Text, My.Forms.Settings.chckPop3ForwardMessage5.Checked, My.Forms.Settings.txtPop3ForwardEmail5.Text, My.Forms.Settings.chckPop3Unread5.Checked, My.Forms.Settings.txtPop3Incoming5.Text, My.Forms.Settings.chckPop3SaveEmails5.Checked, My.Forms.Settings.txtSMTPUsername5.Text, My.Forms.Settings.txtSMTPPassword5.Text, My.Forms.Settings.txtSMTPServer5.Text, My.Forms.Settings.txtSMTPPort5.Text, My.Forms.Settings.chckPop3DeleteMessage5.Checked)
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        pop3Timer5.Enabled = True
+
+        pop3Timer5.Interval = CInt(My.Forms.Settings.txtPop3Seconds5.Text) * 1000
+
+        enablebuttons()
+
+    End Sub
+
+    Private Sub checkmail6()
+
+        Try
+
+            disablebuttons()
+
+            pop3Timer6.Interval = 1000000000
+
+            txtstring.Text = txtstring.Text & "Checking for email POP3 (6)....." & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+
+            ' Forwarding for mailbox 6 uses SMTP account 6's settings, the same account Sendmail6
+            ' sends from.
+            checkthemail(My.Forms.Settings.txtpop3UserName6.Text, My.Forms.Settings.txtpop3Password6.Text, My.Forms.Settings.txtpop3Server6.Text, My.Forms.Settings.txtpop3Port6.Text, My.Forms.Settings.chckPop3ForwardMessage6.Checked, My.Forms.Settings.txtPop3ForwardEmail6.Text, My.Forms.Settings.chckPop3Unread6.Checked, My.Forms.Settings.txtPop3Incoming6.Text, My.Forms.Settings.chckPop3SaveEmails6.Checked, My.Forms.Settings.txtSMTPUsername6.Text, My.Forms.Settings.txtSMTPPassword6.Text, My.Forms.Settings.txtSMTPServer6.Text, My.Forms.Settings.txtSMTPPort6.Text, My.Forms.Settings.chckPop3DeleteMessage6.Checked)
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        pop3Timer6.Enabled = True
+
+        pop3Timer6.Interval = CInt(My.Forms.Settings.txtPop3Seconds6.Text) * 1000
+
+        enablebuttons()
+
+    End Sub
+
+    Private Sub checkmail7()
+
+        Try
+
+            disablebuttons()
+
+            pop3Timer7.Interval = 1000000000
+
+            txtstring.Text = txtstring.Text & "Checking for email POP3 (7)....." & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+
+            ' Forwarding for mailbox 7 uses SMTP account 7's settings, the same account Sendmail7
+            ' sends from.
+            checkthemail(My.Forms.Settings.txtpop3UserName7.Text, My.Forms.Settings.txtpop3Password7.Text, My.Forms.Settings.txtpop3Server7.Text, My.Forms.Settings.txtpop3Port7.Text, My.Forms.Settings.chckPop3ForwardMessage7.Checked, My.Forms.Settings.txtPop3ForwardEmail7.Text, My.Forms.Settings.chckPop3Unread7.Checked, My.Forms.Settings.txtPop3Incoming7.Text, My.Forms.Settings.chckPop3SaveEmails7.Checked, My.Forms.Settings.txtSMTPUsername7.Text, My.Forms.Settings.txtSMTPPassword7.Text, My.Forms.Settings.txtSMTPServer7.Text, My.Forms.Settings.txtSMTPPort7.Text, My.Forms.Settings.chckPop3DeleteMessage7.Checked)
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        pop3Timer7.Enabled = True
+
+        pop3Timer7.Interval = CInt(My.Forms.Settings.txtPop3Seconds7.Text) * 1000
+
+        enablebuttons()
+
+    End Sub
+
+    Private Sub checkmail8()
+
+        Try
+
+            disablebuttons()
+
+            pop3Timer8.Interval = 1000000000
+
+            txtstring.Text = txtstring.Text & "Checking for email POP3 (8)....." & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+
+            ' Forwarding for mailbox 8 uses SMTP account 8's settings, the same account Sendmail8
+            ' sends from.
+            checkthemail(My.Forms.Settings.txtpop3UserName8.Text, My.Forms.Settings.txtpop3Password8.Text, My.Forms.Settings.txtpop3Server8.Text, My.Forms.Settings.txtpop3Port8.Text, My.Forms.Settings.chckPop3ForwardMessage8.Checked, My.Forms.Settings.txtPop3ForwardEmail8.Text, My.Forms.Settings.chckPop3Unread8.Checked, My.Forms.Settings.txtPop3Incoming8.Text, My.Forms.Settings.chckPop3SaveEmails8.Checked, My.Forms.Settings.txtSMTPUsername8.Text, My.Forms.Settings.txtSMTPPassword8.Text, My.Forms.Settings.txtSMTPServer8.Text, My.Forms.Settings.txtSMTPPort8.Text, My.Forms.Settings.chckPop3DeleteMessage8.Checked)
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        pop3Timer8.Enabled = True
+
+        pop3Timer8.Interval = CInt(My.Forms.Settings.txtPop3Seconds8.Text) * 1000
+
+        enablebuttons()
+
+    End Sub
+
+    Private Sub checkmail9()
+
+        Try
+
+            disablebuttons()
+
+            pop3Timer9.Interval = 1000000000
+
+            txtstring.Text = txtstring.Text & "Checking for email POP3 (9)....." & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+
+            ' Forwarding for mailbox 9 uses SMTP account 9's settings, the same account Sendmail9
+            ' sends from.
+            checkthemail(My.Forms.Settings.txtpop3UserName9.Text, My.Forms.Settings.txtpop3Password9.Text, My.Forms.Settings.txtpop3Server9.Text, My.Forms.Settings.txtpop3Port9.Text, My.Forms.Settings.chckPop3ForwardMessage9.Checked, My.Forms.Settings.txtPop3ForwardEmail9.Text, My.Forms.Settings.chckPop3Unread9.Checked, My.Forms.Settings.txtPop3Incoming9.Text, My.Forms.Settings.chckPop3SaveEmails9.Checked, My.Forms.Settings.txtSMTPUsername9.Text, My.Forms.Settings.txtSMTPPassword9.Text, My.Forms.Settings.txtSMTPServer9.Text, My.Forms.Settings.txtSMTPPort9.Text, My.Forms.Settings.chckPop3DeleteMessage9.Checked)
+
+        Catch ex As Exception
+
+            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+
+            txtstring.Refresh()
+
+            txtstring.SelectionStart = txtstring.Text.Length
+            txtstring.ScrollToCaret()
+        End Try
+
+
+        pop3Timer9.Enabled = True
+
+        pop3Timer9.Interval = CInt(My.Forms.Settings.txtPop3Seconds9.Text) * 1000
+
+        enablebuttons()
+
+    End Sub
+
+End Class
+End Namespace
