@@ -1,4 +1,4 @@
-Namespace BririRix
+Namespace _PrisaFen_Emailer
 Partial Class Settings
     Inherits System.Windows.Forms.Form
 

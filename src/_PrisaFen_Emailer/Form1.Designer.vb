@@ -342,7 +342,6 @@ Partial Class Form1
         '
         'SMSPort1
         '
-        Me.SMSPort1.ReceivedBytesThreshold = 1024
         Me.SMSPort1.RtsEnable = True
         '
         'smsTimer1
