@@ -12,6 +12,8 @@ Public MustInherit Class ProgramTest
 
     Protected Sub New()
         Directory.CreateDirectory(Work)
+        ' Every test starts with nothing stored by an earlier one.
+        If GetAllSettings(Settings.AppName, "Settings") IsNot Nothing Then DeleteSetting(Settings.AppName)
         My.MyProject.Forms.Settings = Nothing
         AddHandler PromptWatcher.Tick, AddressOf PressPurchaseOK
         PromptWatcher.Start()
