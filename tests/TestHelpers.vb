@@ -7,6 +7,8 @@ Public MustInherit Class ProgramTest
 
     Protected ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "filesender-test-" & Guid.NewGuid().ToString("N"))
     Protected Form As Form1
+    ' Where tests/servers keeps the test servers' data.
+    Protected Shared ReadOnly Servers As String = Environment.GetEnvironmentVariable("FILESENDER_SERVERS")
     Private ReadOnly PromptWatcher As New Timer With {.Interval = 100}
     Protected PromptsPressed As Integer
 
@@ -26,11 +28,26 @@ Public MustInherit Class ProgramTest
         End Get
     End Property
 
-    ' A folder under this test's own work folder, made empty.
+    ' A folder (under this test's own work folder unless rooted), made empty.
     Protected Function Folder(ByVal name As String) As String
         Dim p As String = Path.Combine(Work, name)
+        If Directory.Exists(p) Then Directory.Delete(p, True)
         Directory.CreateDirectory(p)
         Return p
+    End Function
+
+    ' Writes the files, by name and text, into the folder.
+    Protected Shared Sub WriteFiles(ByVal folder As String, ParamArray nameAndText() As String)
+        For i As Integer = 0 To nameAndText.Length - 1 Step 2
+            File.WriteAllText(Path.Combine(folder, nameAndText(i)), nameAndText(i + 1))
+        Next
+    End Sub
+
+    ' The names of the files in the folder, sorted.
+    Protected Shared Function Names(ByVal folder As String) As String()
+        Dim result As String() = Array.ConvertAll(Directory.GetFiles(folder), AddressOf Path.GetFileName)
+        Array.Sort(result)
+        Return result
     End Function
 
     Protected Function OpenMainWindow() As Form1
@@ -39,23 +56,20 @@ Public MustInherit Class ProgramTest
         Return Form
     End Function
 
+    ' The purchase prompt is the one window the program opens besides its own two: press its OK.
     Private Sub PressPurchaseOK(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As System.Windows.Forms.Form In Application.OpenForms
-            If f IsNot Form AndAlso f IsNot Setup AndAlso FindText(f, "www.vendor.example") Then
-                PromptsPressed += 1
-                f.DialogResult = DialogResult.OK
-                Exit For
+            If f IsNot Form AndAlso Not TypeOf f Is Settings AndAlso f.Visible Then
+                For Each b As Control In f.Controls
+                    If b.Text = "OK" Then
+                        PromptsPressed += 1
+                        CType(b, Button).PerformClick()
+                        Exit Sub
+                    End If
+                Next
             End If
         Next
     End Sub
-
-    Private Shared Function FindText(ByVal c As Control, ByVal text As String) As Boolean
-        If c.Text IsNot Nothing AndAlso c.Text.Contains(text) Then Return True
-        For Each child As Control In c.Controls
-            If FindText(child, text) Then Return True
-        Next
-        Return False
-    End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         PromptWatcher.Dispose()
