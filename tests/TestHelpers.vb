@@ -15,7 +15,11 @@ Public MustInherit Class ProgramTest
     Protected Sub New()
         Directory.CreateDirectory(Work)
         ' Every test starts with nothing stored by an earlier one.
-        If GetAllSettings(Settings.AppName, "Settings") IsNot Nothing Then DeleteSetting(Settings.AppName)
+        Try
+            DeleteSetting(Settings.AppName)
+        Catch ex As ArgumentException
+            ' nothing stored yet
+        End Try
         My.MyProject.Forms.Settings = Nothing
         AddHandler PromptWatcher.Tick, AddressOf PressPurchaseOK
         PromptWatcher.Start()
@@ -28,11 +32,17 @@ Public MustInherit Class ProgramTest
         End Get
     End Property
 
-    ' A folder (under this test's own work folder unless rooted), made empty.
+    ' A folder (under this test's own work folder unless rooted), made empty; a server's folder
+    ' itself stays, as the server may use it as another user.
     Protected Function Folder(ByVal name As String) As String
         Dim p As String = Path.Combine(Work, name)
-        If Directory.Exists(p) Then Directory.Delete(p, True)
         Directory.CreateDirectory(p)
+        For Each f As String In Directory.GetFiles(p)
+            File.Delete(f)
+        Next
+        For Each d As String In Directory.GetDirectories(p)
+            Directory.Delete(d, True)
+        Next
         Return p
     End Function
 
