@@ -18,6 +18,19 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub CopyFromPop3OneFillsTheLastProfile()
+        Setup.Show()
+        Setup.chckPop3Enabled.Checked = True
+        Setup.txtpop3Server.Text = "pop.example.test"
+        Setup.TabControl1.SelectedTab = Setup.tabPop3
+        Setup.TabControl2.SelectedTab = Setup.TabPage10
+        Setup.Button9.PerformClick()
+        Assert.True(Setup.chckPop3Enabled10.Checked)
+        Assert.Equal("pop.example.test", Setup.txtpop3Server10.Text)
+        Assert.Equal("", Setup.txtpop3Server9.Text)
+    End Sub
+
+    <Fact>
     Public Sub ReturnClosesTheDialog()
         Setup.Show()
         Setup.btnReturn.PerformClick()

@@ -33,6 +33,21 @@ Public Class SmsTests
     End Sub
 
     <Fact>
+    Public Sub SmsTimerSendsForItsEnabledSlot()
+        SetUpSlotOne()
+        WriteFiles(Outgoing, "a.txt", "+447000001" & vbCrLf & "On time")
+        Setup.chckSMSSendEnabled.Checked = True
+        OpenMainWindow()
+        Dim clock As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        While Form.txtSMSFilesExported.Text = "0" AndAlso clock.ElapsedMilliseconds < 10000
+            Application.DoEvents()
+        End While
+
+        Assert.Equal({"+447000001" & vbTab & "On time"}, File.ReadAllLines(Outbox))
+        Assert.Equal(600000, Form.smsTimer1.Interval)
+    End Sub
+
+    <Fact>
     Public Sub ManualSmsReceivesEveryMessageAndDeletesItFromTheModem()
         SetUpSlotOne()
         File.WriteAllText(Inbox, "+447000003" & vbTab & "First in" & vbLf & "+447000004" & vbTab & "Two\nlines" & vbLf)

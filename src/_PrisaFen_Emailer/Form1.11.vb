@@ -29,9 +29,7 @@ Partial Public Class Form1
                     addtolog("SMS : " & afile.FullName & " Sent to " & lines(0).Trim)
                 Catch ex As Exception
                     addtolog(afile.Name & " : " & ex.Message)
-                    Dim errorfile As String = System.IO.Path.Combine(thiserrordirectory, afile.Name)
-                    If System.IO.File.Exists(errorfile) Then System.IO.File.Delete(errorfile)
-                    afile.MoveTo(errorfile)
+                    movetofolder(afile, thiserrordirectory)
                 End Try
             Next
         Catch ex As Exception

@@ -29,9 +29,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 addtolog(afile.Name & " : " & ex.Message)
                 Try
-                    Dim errorfile As String = System.IO.Path.Combine(thiserrordirectory, afile.Name)
-                    If System.IO.File.Exists(errorfile) Then System.IO.File.Delete(errorfile)
-                    afile.MoveTo(errorfile)
+                    movetofolder(afile, thiserrordirectory)
                 Catch moveex As Exception
                     addtolog(moveex.Message)
                 End Try
@@ -63,6 +61,13 @@ Partial Public Class Form1
         If message.To.Count + message.CC.Count + message.Bcc.Count = 0 Then Throw New FormatException("The message names no recipient")
         Return message
     End Function
+
+    ' Moves the file into the folder, in place of one of the same name.
+    Private Sub movetofolder(ByVal thisfile As System.IO.FileInfo, ByVal thisfolder As String)
+        Dim target As String = System.IO.Path.Combine(thisfolder, thisfile.Name)
+        If System.IO.File.Exists(target) Then System.IO.File.Delete(target)
+        thisfile.MoveTo(target)
+    End Sub
 
     ' Adds a line to the log and keeps it in view while the UI thread is busy.
     Private Sub addtolog(ByVal thistext As String)
