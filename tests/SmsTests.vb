@@ -61,13 +61,14 @@ Public Class SmsTests
     End Sub
 
     <Fact>
-    Public Sub MessageWithoutNumberGoesToTheErrorFolder()
+    Public Sub MessageWithoutNumberOrRefusedGoesToTheErrorFolder()
         SetUpSlotOne()
-        WriteFiles(Outgoing, "a.txt", "" & vbCrLf & "No number")
+        WriteFiles(Outgoing, "a.txt", "" & vbCrLf & "No number", "b.txt", "not a number" & vbCrLf & "Refused")
         Setup.chckSMSSendEnabled.Checked = True
         OpenMainWindow().btnManualSMS.PerformClick()
 
-        Assert.Equal({"a.txt"}, Names(Errors))
+        Assert.Equal({"a.txt", "b.txt"}, Names(Errors))
+        Assert.Contains("ERROR", Form.txtstring.Text)
         Assert.Empty(Names(Outgoing))
         Assert.False(File.Exists(Outbox))
         Assert.Equal("0", Form.txtSMSFilesExported.Text)
