@@ -9,7 +9,8 @@ Public Class FtpTests
     Private Sub SetUpProfileOne(ByVal password As String)
         Setup.chckFTPSendEnabled.Checked = True
         Setup.chckFTPReceiveEnabled.Checked = True
-        Setup.txtFTPServername.Text = "127.0.0.1:2121"
+        Setup.txtFTPServername.Text = "127.0.0.1"
+        Setup.txtFTPPort.Text = "2121"
         Setup.txtFTPUsername.Text = "test"
         Setup.txtFTPPassword.Text = password
         Setup.txtFTPOutgoing.Text = Outgoing
@@ -52,5 +53,15 @@ Public Class FtpTests
         Assert.Equal({"c.txt"}, Names(Download))
         Assert.Equal("0", Form.txtFTPFilesExported.Text)
         Assert.Equal("0", Form.txtFTPFilesImported.Text)
+    End Sub
+
+    <Fact>
+    Public Sub UnusableSecondsFieldStillReArmsTheTimerAndTheButtons()
+        SetUpProfileOne("secret")
+        Setup.txtFTPSeconds.Text = ""
+        OpenMainWindow().btnManualFTP.PerformClick()
+
+        Assert.Equal(600000, Form.ftpTimer.Interval)
+        Assert.True(Form.btnQuit.Enabled)
     End Sub
 End Class

@@ -74,4 +74,21 @@ Public Class Pop3Tests
         Assert.Empty(Names(Incoming))
         Assert.Equal("0", Form.txtFilesImported.Text)
     End Sub
+
+    <Fact>
+    Public Sub UnusableSecondsFieldStillReArmsTheTimersAndTheButtons()
+        SetUpAccountOne("secret")
+        Setup.txtPop3Seconds.Text = ""
+        Setup.Show()
+        Setup.TabControl1.SelectedTab = Setup.tabPop3
+        Setup.TabControl2.SelectedTab = Setup.TabPage10
+        Setup.Button9.PerformClick()
+        Setup.txtPop3Seconds10.Text = "0"
+        OpenMainWindow().btnManualReceive.PerformClick()
+
+        Assert.Equal("4", Form.txtFilesImported.Text)
+        Assert.Equal(600000, Form.pop3Timer.Interval)
+        Assert.Equal(600000, Form.pop3Timer10.Interval)
+        Assert.True(Form.btnQuit.Enabled)
+    End Sub
 End Class

@@ -73,4 +73,16 @@ Public Class SmsTests
         Assert.False(File.Exists(Outbox))
         Assert.Equal("0", Form.txtSMSFilesExported.Text)
     End Sub
+
+    <Fact>
+    Public Sub UnusableSecondsFieldStillReArmsTheTimer()
+        SetUpSlotOne()
+        WriteFiles(Outgoing, "a.txt", "+447000001" & vbCrLf & "Hello")
+        Setup.chckSMSSendEnabled.Checked = True
+        Setup.txtSMSSeconds.Text = "soon"
+        OpenMainWindow().btnManualSMS.PerformClick()
+
+        Assert.Equal("1", Form.txtSMSFilesExported.Text)
+        Assert.Equal(600000, Form.smsTimer1.Interval)
+    End Sub
 End Class

@@ -50,4 +50,20 @@ Public Class SmtpTests
         Assert.Equal("1", Form.txtFilesExported.Text)
         Assert.Single(Directory.GetFiles(Arrived))
     End Sub
+
+    <Fact>
+    Public Sub UnusableSecondsFieldStillReArmsTheTimersAndTheButtons()
+        WriteFiles(Outgoing, "one.txt", "To: first@example.test" & vbCrLf & "Subject: First" & vbCrLf & vbCrLf & "Body one")
+        SetUpAccountOne()
+        Setup.txtSMTPSeconds.Text = "ten"
+        Setup.chckSMTPEnabled5.Checked = True
+        Setup.txtSMTPOutgoing5.Text = Folder("mail-out5")
+        Setup.txtSMTPSeconds5.Text = ""
+        OpenMainWindow().btnManualSend.PerformClick()
+
+        Assert.Single(Directory.GetFiles(Arrived))
+        Assert.Equal(600000, Form.smtpTimer.Interval)
+        Assert.Equal(600000, Form.smtpTimer5.Interval)
+        Assert.True(Form.btnQuit.Enabled)
+    End Sub
 End Class

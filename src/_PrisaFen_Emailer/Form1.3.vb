@@ -268,6 +268,18 @@ Partial Public Class Form1
         startpage()
     End Sub
 
+    ''' <summary>
+    ''' Re-arms a timer after its run from a seconds field, by the rule and with the 10 minute
+    ''' fallback of btnSettings_Click, so a bad field never stops the run that calls this.
+    ''' </summary>
+    Private Sub setinterval(ByVal thistimer As System.Windows.Forms.Timer, ByVal thisseconds As String)
+        Try
+            thistimer.Interval = CInt(thisseconds) * 1000
+        Catch ex As Exception
+            thistimer.Interval = 600000
+        End Try
+    End Sub
+
     Private Sub btnManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManual.Click
         checkall()
     End Sub
@@ -318,10 +330,10 @@ Partial Public Class Form1
             txtstring.ScrollToCaret()
         End Try
 
-        ' This conversion sits outside the Try. It reads the seconds field again, so an edit made
-        ' since the dialog closed takes effect here.
+        ' This reads the seconds field again, so an edit made since the dialog closed takes effect
+        ' here. A bad field gives the 10 minute fallback (setinterval).
         pop3Timer.Enabled = True
-        pop3Timer.Interval = CInt(Settings.txtPop3Seconds.Text) * 1000
+        setinterval(pop3Timer, Settings.txtPop3Seconds.Text)
         enablebuttons()
     End Sub
     ''' <summary>
@@ -339,10 +351,9 @@ Partial Public Class Form1
             txtstring.SelectionStart = txtstring.Text.Length
             txtstring.ScrollToCaret()
         End Try
-        ' The timer is re-armed from txtSMTPSeconds, as above. This conversion is also outside the
-        ' Try.
+        ' The timer is re-armed from txtSMTPSeconds, as above.
         smtpTimer.Enabled = True
-        smtpTimer.Interval = CInt(Settings.txtSMTPSeconds.Text) * 1000
+        setinterval(smtpTimer, Settings.txtSMTPSeconds.Text)
         enablebuttons()
     End Sub
 

@@ -73,9 +73,9 @@ Partial Public Class Form1
                 txtstring.Text = txtstring.Text & afile.FullName & vbCrLf
                 ' A new client is built for every file, so one file's connection state never
                 ' carries over to the next.
-                Dim ftp As New Utilities.FTP.FTPclient(thisserver, thisusername, thispassword)
+                Dim ftp As New Utilities.FTP.FTPclient(thisserver & ":" & thisport, thisusername, thispassword)
                 Dim source As Object = afile.FullName
-                Dim ds As Object = "\"
+                Dim ds As Object = "/"
                 Try
                     ' This decides whether a separator goes between the directory and the file
                     ' name. An empty directory makes the Substring index -1 and throw, and the
@@ -86,7 +86,7 @@ Partial Public Class Form1
                 Catch ex As Exception
                     ds = ""
                 End Try
-                ' For example "/out/" plus a.txt gives "/out/a.txt", "/out" gives "/out\a.txt",
+                ' For example "/out/" plus a.txt gives "/out/a.txt", "/out" gives "/out/a.txt",
                 ' and an empty directory gives just "a.txt".
                 Dim dest As Object = thisuploaddirectory & ds & afile.Name
                 ftp.Upload(source, dest)
@@ -150,9 +150,8 @@ Partial Public Class Form1
         ftpTimer.Enabled = True
         ' The interval is seconds times 1000, so 300 gives 300000 ms. The value must be from 1 to
         ' 2147483: zero or less is rejected by Timer.Interval, and larger values overflow the
-        ' Integer product. Either failure, or non-numeric text, throws outside the Try and leaves
-        ' the timer enabled at the long interval.
-        ftpTimer.Interval = CInt(Settings.txtFTPSeconds.Text) * 1000
+        ' Integer product. Either failure, or non-numeric text, gives the 10 minute fallback.
+        setinterval(ftpTimer, Settings.txtFTPSeconds.Text)
     End Sub
 
     ''' <summary>
@@ -175,7 +174,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer2.Enabled = True
-        ftpTimer2.Interval = CInt(Settings.txtFTPSeconds2.Text) * 1000
+        setinterval(ftpTimer2, Settings.txtFTPSeconds2.Text)
     End Sub
     ''' <summary>
     ''' Same steps as sendftp, using profile 3's settings and ftpTimer3.
@@ -197,7 +196,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer3.Enabled = True
-        ftpTimer3.Interval = CInt(Settings.txtFTPSeconds3.Text) * 1000
+        setinterval(ftpTimer3, Settings.txtFTPSeconds3.Text)
     End Sub
     ''' <summary>
     ''' Same steps as sendftp, using profile 4's settings and ftpTimer4.
@@ -219,7 +218,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer4.Enabled = True
-        ftpTimer4.Interval = CInt(Settings.txtFTPSeconds4.Text) * 1000
+        setinterval(ftpTimer4, Settings.txtFTPSeconds4.Text)
     End Sub
     ''' <summary>
     ''' Same steps as sendftp, using profile 5's settings and ftpTimer5.
@@ -241,7 +240,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer5.Enabled = True
-        ftpTimer5.Interval = CInt(Settings.txtFTPSeconds5.Text) * 1000
+        setinterval(ftpTimer5, Settings.txtFTPSeconds5.Text)
     End Sub
     ''' <summary>
     ''' Same steps as sendftp, using profile 6's settings and ftpTimer6.
@@ -263,7 +262,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer6.Enabled = True
-        ftpTimer6.Interval = CInt(Settings.txtFTPSeconds6.Text) * 1000
+        setinterval(ftpTimer6, Settings.txtFTPSeconds6.Text)
     End Sub
     ''' <summary>
     ''' Same steps as sendftp, using profile 7's settings and ftpTimer7.
@@ -285,7 +284,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer7.Enabled = True
-        ftpTimer7.Interval = CInt(Settings.txtFTPSeconds7.Text) * 1000
+        setinterval(ftpTimer7, Settings.txtFTPSeconds7.Text)
     End Sub
     ''' <summary>
     ''' Same steps as sendftp, using profile 8's settings and ftpTimer8.
@@ -307,7 +306,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer8.Enabled = True
-        ftpTimer8.Interval = CInt(Settings.txtFTPSeconds8.Text) * 1000
+        setinterval(ftpTimer8, Settings.txtFTPSeconds8.Text)
     End Sub
     ''' <summary>
     ''' Same steps as sendftp, using profile 9's settings and ftpTimer9.
@@ -329,7 +328,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer9.Enabled = True
-        ftpTimer9.Interval = CInt(Settings.txtFTPSeconds9.Text) * 1000
+        setinterval(ftpTimer9, Settings.txtFTPSeconds9.Text)
     End Sub
     ''' <summary>
     ''' Same steps as sendftp, using profile 10's settings and ftpTimer10.
@@ -351,7 +350,7 @@ Partial Public Class Form1
         End Try
         enablebuttons()
         ftpTimer10.Enabled = True
-        ftpTimer10.Interval = CInt(Settings.txtFTPSeconds10.Text) * 1000
+        setinterval(ftpTimer10, Settings.txtFTPSeconds10.Text)
     End Sub
 
 

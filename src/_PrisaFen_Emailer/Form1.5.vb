@@ -35,7 +35,7 @@ Partial Public Class Form1
             thisdownloaddirectory = thisdownloaddirectory & ftpplusdownload
 
             'new ftp client object
-            Dim client As New Utilities.FTP.FTPclient(thisserver, thisusername, thispassword)
+            Dim client As New Utilities.FTP.FTPclient(thisserver & ":" & thisport, thisusername, thispassword)
 
             'simple file list
             Dim lst As List(Of String) = client.ListDirectory(thisdownloaddirectory)
@@ -168,16 +168,14 @@ Partial Public Class Form1
                 txtstring.SelectionStart = txtstring.Text.Length
                 txtstring.ScrollToCaret()
             End Try
-            ' Buttons are re-enabled before the interval is reset, so they come back even if the
-            ' line below throws.
+            ' Buttons are re-enabled before the interval is reset.
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer.Enabled = True
-            ' Restores the chosen period in seconds, so "60" gives 60,000 ms. This runs outside
-            ' the Try. Text that is not a whole number, or above 2,147,483 seconds so that the
-            ' multiply overflows Integer, throws to the caller and leaves the long interval in
-            ' place. A value of 0 is rejected by Timer.Interval.
-            ftpTimer.Interval = CInt(Settings.txtFTPSeconds.Text) * 1000
+            ' Restores the chosen period in seconds, so "60" gives 60,000 ms. Text that is not a
+            ' whole number, 0, or above 2,147,483 seconds so that the multiply overflows Integer,
+            ' gives the 10 minute fallback instead.
+            setinterval(ftpTimer, Settings.txtFTPSeconds.Text)
         End If
     End Sub
     ''' <summary>
@@ -204,7 +202,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer2.Enabled = True
-            ftpTimer2.Interval = CInt(Settings.txtFTPSeconds2.Text) * 1000
+            setinterval(ftpTimer2, Settings.txtFTPSeconds2.Text)
         End If
     End Sub
     Private Sub receiveftp3()
@@ -227,7 +225,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer3.Enabled = True
-            ftpTimer3.Interval = CInt(Settings.txtFTPSeconds3.Text) * 1000
+            setinterval(ftpTimer3, Settings.txtFTPSeconds3.Text)
         End If
     End Sub
     Private Sub receiveftp4()
@@ -250,7 +248,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer4.Enabled = True
-            ftpTimer4.Interval = CInt(Settings.txtFTPSeconds4.Text) * 1000
+            setinterval(ftpTimer4, Settings.txtFTPSeconds4.Text)
         End If
     End Sub
     Private Sub receiveftp5()
@@ -273,7 +271,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer5.Enabled = True
-            ftpTimer5.Interval = CInt(Settings.txtFTPSeconds5.Text) * 1000
+            setinterval(ftpTimer5, Settings.txtFTPSeconds5.Text)
         End If
     End Sub
     Private Sub receiveftp6()
@@ -296,7 +294,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer6.Enabled = True
-            ftpTimer6.Interval = CInt(Settings.txtFTPSeconds6.Text) * 1000
+            setinterval(ftpTimer6, Settings.txtFTPSeconds6.Text)
         End If
     End Sub
     Private Sub receiveftp7()
@@ -319,7 +317,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer7.Enabled = True
-            ftpTimer7.Interval = CInt(Settings.txtFTPSeconds7.Text) * 1000
+            setinterval(ftpTimer7, Settings.txtFTPSeconds7.Text)
         End If
     End Sub
     Private Sub receiveftp8()
@@ -342,7 +340,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer8.Enabled = True
-            ftpTimer8.Interval = CInt(Settings.txtFTPSeconds8.Text) * 1000
+            setinterval(ftpTimer8, Settings.txtFTPSeconds8.Text)
         End If
     End Sub
     Private Sub receiveftp9()
@@ -365,7 +363,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer9.Enabled = True
-            ftpTimer9.Interval = CInt(Settings.txtFTPSeconds9.Text) * 1000
+            setinterval(ftpTimer9, Settings.txtFTPSeconds9.Text)
         End If
     End Sub
     Private Sub receiveftp10()
@@ -388,7 +386,7 @@ Partial Public Class Form1
             enablebuttons()
             'reset timer back to originaly chosen interval
             ftpTimer10.Enabled = True
-            ftpTimer10.Interval = CInt(Settings.txtFTPSeconds10.Text) * 1000
+            setinterval(ftpTimer10, Settings.txtFTPSeconds10.Text)
         End If
     End Sub
 
@@ -412,10 +410,10 @@ Partial Public Class Form1
 
         End Try
         ' The interval is restored after the Try. A non-numeric, zero or overflowing seconds value
-        ' throws here, and enablebuttons below is then skipped, which leaves the buttons disabled.
+        ' gives the 10 minute fallback, and enablebuttons below still runs.
         smtpTimer2.Enabled = True
         'timer goes on forever
-        smtpTimer2.Interval = CInt(Settings.txtSMTPSeconds2.Text) * 1000
+        setinterval(smtpTimer2, Settings.txtSMTPSeconds2.Text)
         enablebuttons()
     End Sub
 
@@ -440,7 +438,7 @@ Partial Public Class Form1
         End Try
         smtpTimer3.Enabled = True
         'timer goes on forever
-        smtpTimer3.Interval = CInt(Settings.txtSMTPSeconds3.Text) * 1000
+        setinterval(smtpTimer3, Settings.txtSMTPSeconds3.Text)
         enablebuttons()
     End Sub
 
@@ -464,7 +462,7 @@ Partial Public Class Form1
         End Try
         smtpTimer4.Enabled = True
         'timer goes on forever
-        smtpTimer4.Interval = CInt(Settings.txtSMTPSeconds4.Text) * 1000
+        setinterval(smtpTimer4, Settings.txtSMTPSeconds4.Text)
         enablebuttons()
     End Sub
 

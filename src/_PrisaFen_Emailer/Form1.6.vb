@@ -49,10 +49,10 @@ Partial Public Class Form1
         smtpTimer5.Enabled = True
 
         ' Converts seconds from the settings box to milliseconds, e.g. "30" gives 30,000. CInt
-        ' rounds halves to even, so "2.5" gives 2. Text that is not a number throws here, and
-        ' values above 2,147,483 overflow the Integer multiply. Timer.Interval rejects a result of
-        ' 0 or less.
-        smtpTimer5.Interval = CInt(My.Forms.Settings.txtSMTPSeconds5.Text) * 1000
+        ' rounds halves to even, so "2.5" gives 2. Text that is not a number, values above
+        ' 2,147,483 (they overflow the Integer multiply) and a result of 0 or less give the 10
+        ' minute fallback.
+        setinterval(smtpTimer5, My.Forms.Settings.txtSMTPSeconds5.Text)
 
         ' Called last so the buttons return only once this account's timer has been rearmed.
         enablebuttons()
@@ -87,7 +87,7 @@ Partial Public Class Form1
         smtpTimer6.Enabled = True
 
         ' Seconds times 1000, e.g. "45" gives 45,000 ms.
-        smtpTimer6.Interval = CInt(My.Forms.Settings.txtSMTPSeconds6.Text) * 1000
+        setinterval(smtpTimer6, My.Forms.Settings.txtSMTPSeconds6.Text)
 
         enablebuttons()
 
@@ -119,7 +119,7 @@ Partial Public Class Form1
 
         smtpTimer7.Enabled = True
 
-        smtpTimer7.Interval = CInt(My.Forms.Settings.txtSMTPSeconds7.Text) * 1000
+        setinterval(smtpTimer7, My.Forms.Settings.txtSMTPSeconds7.Text)
 
         enablebuttons()
 
@@ -151,7 +151,7 @@ Partial Public Class Form1
 
         smtpTimer8.Enabled = True
 
-        smtpTimer8.Interval = CInt(My.Forms.Settings.txtSMTPSeconds8.Text) * 1000
+        setinterval(smtpTimer8, My.Forms.Settings.txtSMTPSeconds8.Text)
 
         enablebuttons()
 
@@ -183,7 +183,7 @@ Partial Public Class Form1
 
         smtpTimer9.Enabled = True
 
-        smtpTimer9.Interval = CInt(My.Forms.Settings.txtSMTPSeconds9.Text) * 1000
+        setinterval(smtpTimer9, My.Forms.Settings.txtSMTPSeconds9.Text)
 
         enablebuttons()
 
@@ -215,7 +215,7 @@ Partial Public Class Form1
 
         smtpTimer10.Enabled = True
 
-        smtpTimer10.Interval = CInt(My.Forms.Settings.txtSMTPSeconds10.Text) * 1000
+        setinterval(smtpTimer10, My.Forms.Settings.txtSMTPSeconds10.Text)
 
         enablebuttons()
 
@@ -265,9 +265,8 @@ Partial Public Class Form1
         ' Rearms after the check, whether it succeeded or was caught and logged.
         pop3Timer2.Enabled = True
 
-        ' Same seconds-to-milliseconds rule as the SMTP methods: "60" gives 60,000. Text that is
-        ' not a number throws here, and a result of 0 or less is rejected.
-        pop3Timer2.Interval = CInt(My.Forms.Settings.txtPop3Seconds2.Text) * 1000
+        ' Same seconds-to-milliseconds rule and fallback as the SMTP methods: "60" gives 60,000.
+        setinterval(pop3Timer2, My.Forms.Settings.txtPop3Seconds2.Text)
 
         enablebuttons()
 
@@ -304,7 +303,7 @@ Partial Public Class Form1
 
         pop3Timer3.Enabled = True
 
-        pop3Timer3.Interval = CInt(My.Forms.Settings.txtPop3Seconds3.Text) * 1000
+        setinterval(pop3Timer3, My.Forms.Settings.txtPop3Seconds3.Text)
 
         enablebuttons()
 
@@ -341,7 +340,7 @@ Partial Public Class Form1
 
         pop3Timer4.Enabled = True
 
-        pop3Timer4.Interval = CInt(My.Forms.Settings.txtPop3Seconds4.Text) * 1000
+        setinterval(pop3Timer4, My.Forms.Settings.txtPop3Seconds4.Text)
 
         enablebuttons()
 
@@ -379,7 +378,7 @@ Partial Public Class Form1
 
         pop3Timer5.Enabled = True
 
-        pop3Timer5.Interval = CInt(My.Forms.Settings.txtPop3Seconds5.Text) * 1000
+        setinterval(pop3Timer5, My.Forms.Settings.txtPop3Seconds5.Text)
 
         enablebuttons()
 
@@ -417,7 +416,7 @@ Partial Public Class Form1
 
         pop3Timer6.Enabled = True
 
-        pop3Timer6.Interval = CInt(My.Forms.Settings.txtPop3Seconds6.Text) * 1000
+        setinterval(pop3Timer6, My.Forms.Settings.txtPop3Seconds6.Text)
 
         enablebuttons()
 
@@ -455,7 +454,7 @@ Partial Public Class Form1
 
         pop3Timer7.Enabled = True
 
-        pop3Timer7.Interval = CInt(My.Forms.Settings.txtPop3Seconds7.Text) * 1000
+        setinterval(pop3Timer7, My.Forms.Settings.txtPop3Seconds7.Text)
 
         enablebuttons()
 
@@ -493,7 +492,7 @@ Partial Public Class Form1
 
         pop3Timer8.Enabled = True
 
-        pop3Timer8.Interval = CInt(My.Forms.Settings.txtPop3Seconds8.Text) * 1000
+        setinterval(pop3Timer8, My.Forms.Settings.txtPop3Seconds8.Text)
 
         enablebuttons()
 
@@ -531,7 +530,7 @@ Partial Public Class Form1
 
         pop3Timer9.Enabled = True
 
-        pop3Timer9.Interval = CInt(My.Forms.Settings.txtPop3Seconds9.Text) * 1000
+        setinterval(pop3Timer9, My.Forms.Settings.txtPop3Seconds9.Text)
 
         enablebuttons()
 

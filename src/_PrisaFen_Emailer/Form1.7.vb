@@ -53,11 +53,9 @@ Partial Public Class Form1
         pop3Timer10.Enabled = True
         ' This replaces the 1,000,000,000 ms hold-off (about 11.6 days) set at the start. Seconds
         ' become milliseconds: "60" gives 60000. CInt rounds fractions, so "2.5" gives 2. Text
-        ' that is not a number makes CInt throw. "0" gives an interval the Timer rejects. Anything
-        ' above 2147483 overflows the Integer multiply: 2147484 * 1000 is more than 2,147,483,647.
-        ' This line sits outside the Try, so any of these failures leaves the enablebuttons call
-        ' below unreached.
-        pop3Timer10.Interval = CInt(Settings.txtPop3Seconds10.Text) * 1000
+        ' that is not a number, "0", and anything above 2147483 (2147484 * 1000 is more than
+        ' 2,147,483,647) give the 10 minute fallback, and the enablebuttons call below is reached.
+        setinterval(pop3Timer10, Settings.txtPop3Seconds10.Text)
 
         ' This is reached whether or not checkthemail threw, because the Catch above handles every
         ' Exception.
@@ -610,9 +608,8 @@ Partial Public Class Form1
         smsTimer1.Enabled = True
         ' smsTimer1 is enabled here even if it was off before, so a manual send also starts the
         ' timed SMS runs for this slot. Seconds become milliseconds: "30" gives 30000. The same
-        ' CInt limits as the POP3 interval apply. Non-numeric text throws, "0" is rejected by the
-        ' Timer, and values above 2147483 overflow. Nothing here catches those errors.
-        smsTimer1.Interval = CInt(Settings.txtSMSSeconds.Text) * 1000
+        ' CInt limits and 10 minute fallback as the POP3 interval apply.
+        setinterval(smsTimer1, Settings.txtSMSSeconds.Text)
 
     End Sub
 
@@ -633,7 +630,7 @@ Partial Public Class Form1
         smsTimer1.Enabled = True
         ' This uses the same txtSMSSeconds as sendsms. When both run in one click, smsTimer1 is
         ' re-armed twice with the same value, and the countdown is taken from this later setting.
-        smsTimer1.Interval = CInt(Settings.txtSMSSeconds.Text) * 1000
+        setinterval(smsTimer1, Settings.txtSMSSeconds.Text)
 
     End Sub
 
@@ -653,7 +650,7 @@ Partial Public Class Form1
         smsTimer2.Enabled = True
         ' Slot 2 pairs with smsTimer2 and the settings with suffix 2. The same
         ' seconds-to-milliseconds rule applies: "15" gives 15000.
-        smsTimer2.Interval = CInt(Settings.txtSMSSeconds2.Text) * 1000
+        setinterval(smsTimer2, Settings.txtSMSSeconds2.Text)
 
     End Sub
 
@@ -669,7 +666,7 @@ Partial Public Class Form1
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer2.Enabled = True
         ' This re-arms smsTimer2 after receiving, with the same value sendsms2 uses.
-        smsTimer2.Interval = CInt(Settings.txtSMSSeconds2.Text) * 1000
+        setinterval(smsTimer2, Settings.txtSMSSeconds2.Text)
 
     End Sub
 
@@ -689,7 +686,7 @@ Partial Public Class Form1
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer3.Enabled = True
         ' Slot 3 pairs with smsTimer3 and the settings with suffix 3.
-        smsTimer3.Interval = CInt(Settings.txtSMSSeconds3.Text) * 1000
+        setinterval(smsTimer3, Settings.txtSMSSeconds3.Text)
 
     End Sub
 
@@ -704,7 +701,7 @@ Partial Public Class Form1
                      Settings.txtSMSIncoming3.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer3.Enabled = True
-        smsTimer3.Interval = CInt(Settings.txtSMSSeconds3.Text) * 1000
+        setinterval(smsTimer3, Settings.txtSMSSeconds3.Text)
 
     End Sub
 
@@ -724,7 +721,7 @@ Partial Public Class Form1
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer4.Enabled = True
         ' Slot 4 pairs with smsTimer4 and the settings with suffix 4.
-        smsTimer4.Interval = CInt(Settings.txtSMSSeconds4.Text) * 1000
+        setinterval(smsTimer4, Settings.txtSMSSeconds4.Text)
 
     End Sub
 
@@ -739,7 +736,7 @@ Partial Public Class Form1
                      Settings.txtSMSIncoming4.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer4.Enabled = True
-        smsTimer4.Interval = CInt(Settings.txtSMSSeconds4.Text) * 1000
+        setinterval(smsTimer4, Settings.txtSMSSeconds4.Text)
 
     End Sub
 
@@ -759,7 +756,7 @@ Partial Public Class Form1
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer5.Enabled = True
         ' Slot 5 pairs with smsTimer5 and the settings with suffix 5.
-        smsTimer5.Interval = CInt(Settings.txtSMSSeconds5.Text) * 1000
+        setinterval(smsTimer5, Settings.txtSMSSeconds5.Text)
 
     End Sub
 
@@ -774,7 +771,7 @@ Partial Public Class Form1
                      Settings.txtSMSIncoming5.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer5.Enabled = True
-        smsTimer5.Interval = CInt(Settings.txtSMSSeconds5.Text) * 1000
+        setinterval(smsTimer5, Settings.txtSMSSeconds5.Text)
 
     End Sub
 
@@ -793,7 +790,7 @@ Partial Public Class Form1
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer6.Enabled = True
         ' Slot 6 pairs with smsTimer6 and the settings with suffix 6.
-        smsTimer6.Interval = CInt(Settings.txtSMSSeconds6.Text) * 1000
+        setinterval(smsTimer6, Settings.txtSMSSeconds6.Text)
 
     End Sub
 
@@ -808,7 +805,7 @@ Partial Public Class Form1
                      Settings.txtSMSIncoming6.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer6.Enabled = True
-        smsTimer6.Interval = CInt(Settings.txtSMSSeconds6.Text) * 1000
+        setinterval(smsTimer6, Settings.txtSMSSeconds6.Text)
 
     End Sub
 
@@ -827,7 +824,7 @@ Partial Public Class Form1
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer7.Enabled = True
         ' Slot 7 pairs with smsTimer7 and the settings with suffix 7.
-        smsTimer7.Interval = CInt(Settings.txtSMSSeconds7.Text) * 1000
+        setinterval(smsTimer7, Settings.txtSMSSeconds7.Text)
 
     End Sub
 
@@ -842,7 +839,7 @@ Partial Public Class Form1
                      Settings.txtSMSIncoming7.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer7.Enabled = True
-        smsTimer7.Interval = CInt(Settings.txtSMSSeconds7.Text) * 1000
+        setinterval(smsTimer7, Settings.txtSMSSeconds7.Text)
 
     End Sub
 
@@ -861,7 +858,7 @@ Partial Public Class Form1
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer8.Enabled = True
         ' Slot 8 pairs with smsTimer8 and the settings with suffix 8.
-        smsTimer8.Interval = CInt(Settings.txtSMSSeconds8.Text) * 1000
+        setinterval(smsTimer8, Settings.txtSMSSeconds8.Text)
 
     End Sub
 
@@ -876,7 +873,7 @@ Partial Public Class Form1
                      Settings.txtSMSIncoming8.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer8.Enabled = True
-        smsTimer8.Interval = CInt(Settings.txtSMSSeconds8.Text) * 1000
+        setinterval(smsTimer8, Settings.txtSMSSeconds8.Text)
 
     End Sub
 

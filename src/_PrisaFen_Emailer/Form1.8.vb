@@ -17,7 +17,7 @@ Partial Public Class Form1
                      Settings.txtSMSSecondsBetweenMessages9.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer9.Enabled = True
-        smsTimer9.Interval = CInt(Settings.txtSMSSeconds9.Text) * 1000
+        setinterval(smsTimer9, Settings.txtSMSSeconds9.Text)
 
     End Sub
 
@@ -32,7 +32,7 @@ Partial Public Class Form1
                      Settings.txtSMSIncoming9.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer9.Enabled = True
-        smsTimer9.Interval = CInt(Settings.txtSMSSeconds9.Text) * 1000
+        setinterval(smsTimer9, Settings.txtSMSSeconds9.Text)
 
     End Sub
 
@@ -50,7 +50,7 @@ Partial Public Class Form1
                      Settings.txtSMSSecondsBetweenMessages10.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer10.Enabled = True
-        smsTimer10.Interval = CInt(Settings.txtSMSSeconds10.Text) * 1000
+        setinterval(smsTimer10, Settings.txtSMSSeconds10.Text)
 
     End Sub
 
@@ -65,7 +65,7 @@ Partial Public Class Form1
                      Settings.txtSMSIncoming10.Text)
         'Start the sms timer, enable the timer and set the interval to the one entered in the settings form
         smsTimer10.Enabled = True
-        smsTimer10.Interval = CInt(Settings.txtSMSSeconds10.Text) * 1000
+        setinterval(smsTimer10, Settings.txtSMSSeconds10.Text)
 
     End Sub
 

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' of milliseconds. On the UI thread the form stops repainting and none of the timers below can
     ''' tick until it returns.
     ''' </summary>
-    Private Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
+    Private Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 #End Region
 
     Private Vendor_ID As String = ""
