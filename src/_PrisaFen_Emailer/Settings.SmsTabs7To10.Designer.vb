@@ -6,7 +6,7 @@ Partial Class Settings
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart10()
+    Private Sub InitializeSmsTabs7To10()
         Me.txtSMSStopBits6.Size = New System.Drawing.Size(39, 20)
         Me.txtSMSStopBits6.TabIndex = 214
         Me.txtSMSStopBits6.Text = "1"

@@ -6,7 +6,7 @@ Partial Class Settings
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializePop3Tab10AndSmtpTabs1To4()
         Me.chckPop3Enabled9.Location = New System.Drawing.Point(222, 17)
         Me.chckPop3Enabled9.Name = "chckPop3Enabled9"
         Me.chckPop3Enabled9.Size = New System.Drawing.Size(15, 14)

@@ -6,7 +6,7 @@ Partial Class Settings
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart9()
+    Private Sub InitializeSmsTabs3To6()
         '
         'txtSMSBaudRate2
         '

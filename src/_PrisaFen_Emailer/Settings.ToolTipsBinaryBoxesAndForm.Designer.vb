@@ -6,7 +6,7 @@ Partial Class Settings
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart11()
+    Private Sub InitializeToolTipsBinaryBoxesAndForm()
         Me.Label487.Size = New System.Drawing.Size(109, 13)
         Me.Label487.TabIndex = 239
         Me.Label487.Text = "(Network Dependant)"

@@ -6,7 +6,7 @@ Partial Class Settings
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeMainAndPop3Tabs1To4()
         Me.txtSMSPort8 = New System.Windows.Forms.TextBox
         Me.btnSMSOutgoing8 = New System.Windows.Forms.Button
         Me.Label464 = New System.Windows.Forms.Label

@@ -6,7 +6,7 @@ Partial Class Settings
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeFtpTabs5To8()
         Me.btnFTPIncoming4.Size = New System.Drawing.Size(21, 23)
         Me.btnFTPIncoming4.TabIndex = 9
         Me.btnFTPIncoming4.Text = ".."

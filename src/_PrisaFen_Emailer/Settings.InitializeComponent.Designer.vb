@@ -1065,16 +1065,16 @@ Partial Class Settings
         Me.txtSMSParity8 = New System.Windows.Forms.TextBox
         Me.txtSMSDataBits8 = New System.Windows.Forms.TextBox
         Me.txtSMSBaudRate8 = New System.Windows.Forms.TextBox
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
-        Me.InitializeComponentPart9()
-        Me.InitializeComponentPart10()
-        Me.InitializeComponentPart11()
+        Me.InitializeMainAndPop3Tabs1To4()
+        Me.InitializePop3Tabs5To9()
+        Me.InitializePop3Tab10AndSmtpTabs1To4()
+        Me.InitializeSmtpTabs5To9()
+        Me.InitializeSmtpTab10AndFtpTabs1To4()
+        Me.InitializeFtpTabs5To8()
+        Me.InitializeFtpTabs9To10AndSmsTabs1To2()
+        Me.InitializeSmsTabs3To6()
+        Me.InitializeSmsTabs7To10()
+        Me.InitializeToolTipsBinaryBoxesAndForm()
     End Sub
 
 End Class

@@ -1,6 +1,0 @@
-Namespace _PrisaFen_Emailer
-Partial Class Settings
-    Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace
