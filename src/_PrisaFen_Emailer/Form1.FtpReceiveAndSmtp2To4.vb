@@ -9,10 +9,6 @@ Namespace _PrisaFen_Emailer
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
     Private Sub receivetheftp(ByVal thisusername As String, ByVal thispassword As String, ByVal thisserver As String, ByVal thisport As String, ByVal thisincomingdirectory As String, ByVal thisdownloaddirectory As String, ByVal thisdeletefiles As Boolean, ByVal thisisbinary As Boolean)
         ' Dir returns an empty string when c:\plus.txt does not exist. In that case a modal box
         ' appears on every poll, and the download waits until it is closed.
@@ -21,7 +17,7 @@ Partial Public Class Form1
         Try
 
             'try and add a / backslash for download directory
-            Dim ftpplusdownload As Object = "/"
+            Dim ftpplusdownload As String = "/"
             Try
                 ' Tests the last character of the directory. An empty or Nothing value throws
                 ' here, and the Catch then leaves the suffix empty so nothing is appended. For
@@ -38,16 +34,16 @@ Partial Public Class Form1
             Dim client As New Utilities.FTP.FTPclient(thisserver & ":" & thisport, thisusername, thispassword)
 
             'simple file list
-            Dim lst As List(Of String) = client.ListDirectory(thisdownloaddirectory)
+            client.ListDirectory(thisdownloaddirectory)
 
             'build file list
-            Dim lst2 As FTPdirectory = client.ListDirectoryDetail(thisdownloaddirectory)
+            Dim listing As FTPdirectory = client.ListDirectoryDetail(thisdownloaddirectory)
 
             'get only the files
-            Dim lst3 As FTPdirectory = lst2.GetFiles("")
+            Dim files As FTPdirectory = listing.GetFiles("")
 
             'add a backslash to the incoming directory if not existing in the text box
-            Dim ftpplus As Object = "\"
+            Dim ftpplus As String = "\"
             Try
                 ' Same rule for the local folder. A trailing "/" or "\" is kept; otherwise "\" is
                 ' added, so "C:\in" and "a.txt" give "C:\in\a.txt".
@@ -60,7 +56,7 @@ Partial Public Class Form1
 
             End If
 
-            For Each file As Utilities.FTP.FTPfileInfo In lst3
+            For Each file As Utilities.FTP.FTPfileInfo In files
                 ' Each file has its own Try, so one failed download or delete is logged and the
                 ' remaining files are still processed.
                 Try

@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' Runs each enabled profile's send, then its receive, in order 1 to 10. Each call finishes
     ''' before the next starts because all of them run on the UI thread.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManualFTP.Click
+    Private Sub btnManualFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManualFTP.Click
         If Settings.chckFTPSendEnabled.Checked Then sendftp()
         If Settings.chckFTPReceiveEnabled.Checked Then receiveftp()
         If Settings.chckFTPSendEnabled2.Checked Then sendftp2()
@@ -39,7 +39,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Sends each enabled mail profile in order 1 to 10, one after another on the UI thread.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManualSend.Click
+    Private Sub btnManualSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManualSend.Click
         If Settings.chckSMTPEnabled.Checked Then Sendmail()
         If Settings.chckSMTPEnabled2.Checked Then Sendmail2()
         If Settings.chckSMTPEnabled3.Checked Then Sendmail3()
@@ -74,23 +74,21 @@ Partial Public Class Form1
                 ' A new client is built for every file, so one file's connection state never
                 ' carries over to the next.
                 Dim ftp As New Utilities.FTP.FTPclient(thisserver & ":" & thisport, thisusername, thispassword)
-                Dim source As Object = afile.FullName
-                Dim ds As Object = "/"
+                Dim separator As String = "/"
                 Try
                     ' This decides whether a separator goes between the directory and the file
                     ' name. An empty directory makes the Substring index -1 and throw, and the
                     ' Catch then leaves no separator.
                     If thisuploaddirectory.Substring(thisuploaddirectory.Trim.Length - 1) = "/" Or thisuploaddirectory.Substring(thisuploaddirectory.Trim.Length - 1) = "\" Then
-                        ds = ""
+                        separator = ""
                     End If
                 Catch ex As Exception
-                    ds = ""
+                    separator = ""
                 End Try
                 ' For example "/out/" plus a.txt gives "/out/a.txt", "/out" gives "/out/a.txt",
                 ' and an empty directory gives just "a.txt".
-                Dim dest As Object = thisuploaddirectory & ds & afile.Name
-                ftp.Upload(source, dest)
-                txtstring.Text = txtstring.Text & "File : " & afile.FullName.ToString & " Uploaded" & vbCrLf
+                ftp.Upload(afile.FullName, thisuploaddirectory & separator & afile.Name)
+                txtstring.Text = txtstring.Text & "File : " & afile.FullName & " Uploaded" & vbCrLf
                 txtstring.Refresh()
                 txtstring.SelectionStart = txtstring.Text.Length
                 txtstring.ScrollToCaret()
@@ -98,7 +96,7 @@ Partial Public Class Form1
                 ' failed to upload stays in the outgoing folder.
                 If thisdeletefiles = True Then
                     File.Delete(afile.FullName)
-                    txtstring.Text = txtstring.Text & "File : " & afile.FullName.ToString & " Deleted" & vbCrLf
+                    txtstring.Text = txtstring.Text & "File : " & afile.FullName & " Deleted" & vbCrLf
                     txtstring.Refresh()
                     txtstring.SelectionStart = txtstring.Text.Length
                     txtstring.ScrollToCaret()

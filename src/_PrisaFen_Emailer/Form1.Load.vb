@@ -8,9 +8,6 @@ Namespace _PrisaFen_Emailer
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region ""
-#End Region
-
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each count is held only as label text and is reset to "0" every time the form loads.
         txtFilesExported.Text = "0"

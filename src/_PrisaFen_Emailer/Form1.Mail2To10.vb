@@ -26,7 +26,7 @@ Partial Public Class Form1
 
             ' The last argument is this account's number as text. Every setting passed here comes
             ' from the Settings controls with the same numeric suffix.
-            sendthemail(My.Forms.Settings.txtSMTPOutgoing5.Text, My.Forms.Settings.txtSMTPError5.Text, My.Forms.Settings.txtSMTPUsername5.Text, My.Forms.Settings.txtSMTPPassword5.Text, My.Forms.Settings.txtSMTPServer5.Text, My.Forms.Settings.txtSMTPPort5.Text, My.Forms.Settings.chckSMTPDeleteFile5.Checked, My.Forms.Settings.chckSMTPSaveEmails5.Checked, "5")
+            sendthemail(Settings.txtSMTPOutgoing5.Text, Settings.txtSMTPError5.Text, Settings.txtSMTPUsername5.Text, Settings.txtSMTPPassword5.Text, Settings.txtSMTPServer5.Text, Settings.txtSMTPPort5.Text, Settings.chckSMTPDeleteFile5.Checked, Settings.chckSMTPSaveEmails5.Checked, "5")
 
         Catch ex As Exception
 
@@ -52,7 +52,7 @@ Partial Public Class Form1
         ' rounds halves to even, so "2.5" gives 2. Text that is not a number, values above
         ' 2,147,483 (they overflow the Integer multiply) and a result of 0 or less give the 10
         ' minute fallback.
-        setinterval(smtpTimer5, My.Forms.Settings.txtSMTPSeconds5.Text)
+        setinterval(smtpTimer5, Settings.txtSMTPSeconds5.Text)
 
         ' Called last so the buttons return only once this account's timer has been rearmed.
         enablebuttons()
@@ -71,7 +71,7 @@ Partial Public Class Form1
             ' Same long interval as in Sendmail5, so this timer stays quiet during the send.
             smtpTimer6.Interval = 1000000000
 
-            sendthemail(My.Forms.Settings.txtSMTPOutgoing6.Text, My.Forms.Settings.txtSMTPError6.Text, My.Forms.Settings.txtSMTPUsername6.Text, My.Forms.Settings.txtSMTPPassword6.Text, My.Forms.Settings.txtSMTPServer6.Text, My.Forms.Settings.txtSMTPPort6.Text, My.Forms.Settings.chckSMTPDeleteFile6.Checked, My.Forms.Settings.chckSMTPSaveEmails6.Checked, "6")
+            sendthemail(Settings.txtSMTPOutgoing6.Text, Settings.txtSMTPError6.Text, Settings.txtSMTPUsername6.Text, Settings.txtSMTPPassword6.Text, Settings.txtSMTPServer6.Text, Settings.txtSMTPPort6.Text, Settings.chckSMTPDeleteFile6.Checked, Settings.chckSMTPSaveEmails6.Checked, "6")
 
         Catch ex As Exception
 
@@ -87,7 +87,7 @@ Partial Public Class Form1
         smtpTimer6.Enabled = True
 
         ' Seconds times 1000, e.g. "45" gives 45,000 ms.
-        setinterval(smtpTimer6, My.Forms.Settings.txtSMTPSeconds6.Text)
+        setinterval(smtpTimer6, Settings.txtSMTPSeconds6.Text)
 
         enablebuttons()
 
@@ -104,7 +104,7 @@ Partial Public Class Form1
 
             smtpTimer7.Interval = 1000000000
 
-            sendthemail(My.Forms.Settings.txtSMTPOutgoing7.Text, My.Forms.Settings.txtSMTPError7.Text, My.Forms.Settings.txtSMTPUsername7.Text, My.Forms.Settings.txtSMTPPassword7.Text, My.Forms.Settings.txtSMTPServer7.Text, My.Forms.Settings.txtSMTPPort7.Text, My.Forms.Settings.chckSMTPDeleteFile7.Checked, My.Forms.Settings.chckSMTPSaveEmails7.Checked, "7")
+            sendthemail(Settings.txtSMTPOutgoing7.Text, Settings.txtSMTPError7.Text, Settings.txtSMTPUsername7.Text, Settings.txtSMTPPassword7.Text, Settings.txtSMTPServer7.Text, Settings.txtSMTPPort7.Text, Settings.chckSMTPDeleteFile7.Checked, Settings.chckSMTPSaveEmails7.Checked, "7")
 
         Catch ex As Exception
 
@@ -119,7 +119,7 @@ Partial Public Class Form1
 
         smtpTimer7.Enabled = True
 
-        setinterval(smtpTimer7, My.Forms.Settings.txtSMTPSeconds7.Text)
+        setinterval(smtpTimer7, Settings.txtSMTPSeconds7.Text)
 
         enablebuttons()
 
@@ -136,7 +136,7 @@ Partial Public Class Form1
 
             smtpTimer8.Interval = 1000000000
 
-            sendthemail(My.Forms.Settings.txtSMTPOutgoing8.Text, My.Forms.Settings.txtSMTPError8.Text, My.Forms.Settings.txtSMTPUsername8.Text, My.Forms.Settings.txtSMTPPassword8.Text, My.Forms.Settings.txtSMTPServer8.Text, My.Forms.Settings.txtSMTPPort8.Text, My.Forms.Settings.chckSMTPDeleteFile8.Checked, My.Forms.Settings.chckSMTPSaveEmails8.Checked, "8")
+            sendthemail(Settings.txtSMTPOutgoing8.Text, Settings.txtSMTPError8.Text, Settings.txtSMTPUsername8.Text, Settings.txtSMTPPassword8.Text, Settings.txtSMTPServer8.Text, Settings.txtSMTPPort8.Text, Settings.chckSMTPDeleteFile8.Checked, Settings.chckSMTPSaveEmails8.Checked, "8")
 
         Catch ex As Exception
 
@@ -151,7 +151,7 @@ Partial Public Class Form1
 
         smtpTimer8.Enabled = True
 
-        setinterval(smtpTimer8, My.Forms.Settings.txtSMTPSeconds8.Text)
+        setinterval(smtpTimer8, Settings.txtSMTPSeconds8.Text)
 
         enablebuttons()
 
@@ -168,7 +168,7 @@ Partial Public Class Form1
 
             smtpTimer9.Interval = 1000000000
 
-            sendthemail(My.Forms.Settings.txtSMTPOutgoing9.Text, My.Forms.Settings.txtSMTPError9.Text, My.Forms.Settings.txtSMTPUsername9.Text, My.Forms.Settings.txtSMTPPassword9.Text, My.Forms.Settings.txtSMTPServer9.Text, My.Forms.Settings.txtSMTPPort9.Text, My.Forms.Settings.chckSMTPDeleteFile9.Checked, My.Forms.Settings.chckSMTPSaveEmails9.Checked, "9")
+            sendthemail(Settings.txtSMTPOutgoing9.Text, Settings.txtSMTPError9.Text, Settings.txtSMTPUsername9.Text, Settings.txtSMTPPassword9.Text, Settings.txtSMTPServer9.Text, Settings.txtSMTPPort9.Text, Settings.chckSMTPDeleteFile9.Checked, Settings.chckSMTPSaveEmails9.Checked, "9")
 
         Catch ex As Exception
 
@@ -183,7 +183,7 @@ Partial Public Class Form1
 
         smtpTimer9.Enabled = True
 
-        setinterval(smtpTimer9, My.Forms.Settings.txtSMTPSeconds9.Text)
+        setinterval(smtpTimer9, Settings.txtSMTPSeconds9.Text)
 
         enablebuttons()
 
@@ -200,7 +200,7 @@ Partial Public Class Form1
 
             smtpTimer10.Interval = 1000000000
 
-            sendthemail(My.Forms.Settings.txtSMTPOutgoing10.Text, My.Forms.Settings.txtSMTPError10.Text, My.Forms.Settings.txtSMTPUsername10.Text, My.Forms.Settings.txtSMTPPassword10.Text, My.Forms.Settings.txtSMTPServer10.Text, My.Forms.Settings.txtSMTPPort10.Text, My.Forms.Settings.chckSMTPDeleteFile10.Checked, My.Forms.Settings.chckSMTPSaveEmails10.Checked, "10")
+            sendthemail(Settings.txtSMTPOutgoing10.Text, Settings.txtSMTPError10.Text, Settings.txtSMTPUsername10.Text, Settings.txtSMTPPassword10.Text, Settings.txtSMTPServer10.Text, Settings.txtSMTPPort10.Text, Settings.chckSMTPDeleteFile10.Checked, Settings.chckSMTPSaveEmails10.Checked, "10")
 
         Catch ex As Exception
 
@@ -215,7 +215,7 @@ Partial Public Class Form1
 
         smtpTimer10.Enabled = True
 
-        setinterval(smtpTimer10, My.Forms.Settings.txtSMTPSeconds10.Text)
+        setinterval(smtpTimer10, Settings.txtSMTPSeconds10.Text)
 
         enablebuttons()
 
@@ -249,7 +249,7 @@ Partial Public Class Form1
 
             ' Forwarding uses the SMTP username, password, server and port with the same number as
             ' this POP3 box, so POP3 account N depends on SMTP account N's settings.
-            checkthemail(My.Forms.Settings.txtpop3UserName2.Text, My.Forms.Settings.txtpop3Password2.Text, My.Forms.Settings.txtpop3Server2.Text, My.Forms.Settings.txtpop3Port2.Text, My.Forms.Settings.chckPop3ForwardMessage2.Checked, My.Forms.Settings.txtPop3ForwardEmail2.Text, My.Forms.Settings.chckPop3Unread2.Checked, My.Forms.Settings.txtPop3Incoming2.Text, My.Forms.Settings.chckPop3SaveEmails2.Checked, My.Forms.Settings.txtSMTPUsername2.Text, My.Forms.Settings.txtSMTPPassword2.Text, My.Forms.Settings.txtSMTPServer2.Text, My.Forms.Settings.txtSMTPPort2.Text, My.Forms.Settings.chckPop3DeleteMessage2.Checked)
+            checkthemail(Settings.txtpop3UserName2.Text, Settings.txtpop3Password2.Text, Settings.txtpop3Server2.Text, Settings.txtpop3Port2.Text, Settings.chckPop3ForwardMessage2.Checked, Settings.txtPop3ForwardEmail2.Text, Settings.chckPop3Unread2.Checked, Settings.txtPop3Incoming2.Text, Settings.chckPop3SaveEmails2.Checked, Settings.txtSMTPUsername2.Text, Settings.txtSMTPPassword2.Text, Settings.txtSMTPServer2.Text, Settings.txtSMTPPort2.Text, Settings.chckPop3DeleteMessage2.Checked)
 
         Catch ex As Exception
 
@@ -266,7 +266,7 @@ Partial Public Class Form1
         pop3Timer2.Enabled = True
 
         ' Same seconds-to-milliseconds rule and fallback as the SMTP methods: "60" gives 60,000.
-        setinterval(pop3Timer2, My.Forms.Settings.txtPop3Seconds2.Text)
+        setinterval(pop3Timer2, Settings.txtPop3Seconds2.Text)
 
         enablebuttons()
 
@@ -288,7 +288,7 @@ Partial Public Class Form1
             txtstring.ScrollToCaret()
 
             ' Forwarding for mailbox 3 uses SMTP account 3's settings.
-            checkthemail(My.Forms.Settings.txtpop3UserName3.Text, My.Forms.Settings.txtpop3Password3.Text, My.Forms.Settings.txtpop3Server3.Text, My.Forms.Settings.txtpop3Port3.Text, My.Forms.Settings.chckPop3ForwardMessage3.Checked, My.Forms.Settings.txtPop3ForwardEmail3.Text, My.Forms.Settings.chckPop3Unread3.Checked, My.Forms.Settings.txtPop3Incoming3.Text, My.Forms.Settings.chckPop3SaveEmails3.Checked, My.Forms.Settings.txtSMTPUsername3.Text, My.Forms.Settings.txtSMTPPassword3.Text, My.Forms.Settings.txtSMTPServer3.Text, My.Forms.Settings.txtSMTPPort3.Text, My.Forms.Settings.chckPop3DeleteMessage3.Checked)
+            checkthemail(Settings.txtpop3UserName3.Text, Settings.txtpop3Password3.Text, Settings.txtpop3Server3.Text, Settings.txtpop3Port3.Text, Settings.chckPop3ForwardMessage3.Checked, Settings.txtPop3ForwardEmail3.Text, Settings.chckPop3Unread3.Checked, Settings.txtPop3Incoming3.Text, Settings.chckPop3SaveEmails3.Checked, Settings.txtSMTPUsername3.Text, Settings.txtSMTPPassword3.Text, Settings.txtSMTPServer3.Text, Settings.txtSMTPPort3.Text, Settings.chckPop3DeleteMessage3.Checked)
 
         Catch ex As Exception
 
@@ -303,7 +303,7 @@ Partial Public Class Form1
 
         pop3Timer3.Enabled = True
 
-        setinterval(pop3Timer3, My.Forms.Settings.txtPop3Seconds3.Text)
+        setinterval(pop3Timer3, Settings.txtPop3Seconds3.Text)
 
         enablebuttons()
 
@@ -325,7 +325,7 @@ Partial Public Class Form1
             txtstring.ScrollToCaret()
 
             ' Forwarding for mailbox 4 uses SMTP account 4's settings.
-            checkthemail(My.Forms.Settings.txtpop3UserName4.Text, My.Forms.Settings.txtpop3Password4.Text, My.Forms.Settings.txtpop3Server4.Text, My.Forms.Settings.txtpop3Port4.Text, My.Forms.Settings.chckPop3ForwardMessage4.Checked, My.Forms.Settings.txtPop3ForwardEmail4.Text, My.Forms.Settings.chckPop3Unread4.Checked, My.Forms.Settings.txtPop3Incoming4.Text, My.Forms.Settings.chckPop3SaveEmails4.Checked, My.Forms.Settings.txtSMTPUsername4.Text, My.Forms.Settings.txtSMTPPassword4.Text, My.Forms.Settings.txtSMTPServer4.Text, My.Forms.Settings.txtSMTPPort4.Text, My.Forms.Settings.chckPop3DeleteMessage4.Checked)
+            checkthemail(Settings.txtpop3UserName4.Text, Settings.txtpop3Password4.Text, Settings.txtpop3Server4.Text, Settings.txtpop3Port4.Text, Settings.chckPop3ForwardMessage4.Checked, Settings.txtPop3ForwardEmail4.Text, Settings.chckPop3Unread4.Checked, Settings.txtPop3Incoming4.Text, Settings.chckPop3SaveEmails4.Checked, Settings.txtSMTPUsername4.Text, Settings.txtSMTPPassword4.Text, Settings.txtSMTPServer4.Text, Settings.txtSMTPPort4.Text, Settings.chckPop3DeleteMessage4.Checked)
 
         Catch ex As Exception
 
@@ -340,7 +340,7 @@ Partial Public Class Form1
 
         pop3Timer4.Enabled = True
 
-        setinterval(pop3Timer4, My.Forms.Settings.txtPop3Seconds4.Text)
+        setinterval(pop3Timer4, Settings.txtPop3Seconds4.Text)
 
         enablebuttons()
 
@@ -363,7 +363,7 @@ Partial Public Class Form1
 
             ' Forwarding for mailbox 5 uses SMTP account 5's settings, the same account Sendmail5
             ' sends from.
-            checkthemail(My.Forms.Settings.txtpop3UserName5.Text, My.Forms.Settings.txtpop3Password5.Text, My.Forms.Settings.txtpop3Server5.Text, My.Forms.Settings.txtpop3Port5.Text, My.Forms.Settings.chckPop3ForwardMessage5.Checked, My.Forms.Settings.txtPop3ForwardEmail5.Text, My.Forms.Settings.chckPop3Unread5.Checked, My.Forms.Settings.txtPop3Incoming5.Text, My.Forms.Settings.chckPop3SaveEmails5.Checked, My.Forms.Settings.txtSMTPUsername5.Text, My.Forms.Settings.txtSMTPPassword5.Text, My.Forms.Settings.txtSMTPServer5.Text, My.Forms.Settings.txtSMTPPort5.Text, My.Forms.Settings.chckPop3DeleteMessage5.Checked)
+            checkthemail(Settings.txtpop3UserName5.Text, Settings.txtpop3Password5.Text, Settings.txtpop3Server5.Text, Settings.txtpop3Port5.Text, Settings.chckPop3ForwardMessage5.Checked, Settings.txtPop3ForwardEmail5.Text, Settings.chckPop3Unread5.Checked, Settings.txtPop3Incoming5.Text, Settings.chckPop3SaveEmails5.Checked, Settings.txtSMTPUsername5.Text, Settings.txtSMTPPassword5.Text, Settings.txtSMTPServer5.Text, Settings.txtSMTPPort5.Text, Settings.chckPop3DeleteMessage5.Checked)
 
         Catch ex As Exception
 
@@ -378,7 +378,7 @@ Partial Public Class Form1
 
         pop3Timer5.Enabled = True
 
-        setinterval(pop3Timer5, My.Forms.Settings.txtPop3Seconds5.Text)
+        setinterval(pop3Timer5, Settings.txtPop3Seconds5.Text)
 
         enablebuttons()
 
@@ -401,7 +401,7 @@ Partial Public Class Form1
 
             ' Forwarding for mailbox 6 uses SMTP account 6's settings, the same account Sendmail6
             ' sends from.
-            checkthemail(My.Forms.Settings.txtpop3UserName6.Text, My.Forms.Settings.txtpop3Password6.Text, My.Forms.Settings.txtpop3Server6.Text, My.Forms.Settings.txtpop3Port6.Text, My.Forms.Settings.chckPop3ForwardMessage6.Checked, My.Forms.Settings.txtPop3ForwardEmail6.Text, My.Forms.Settings.chckPop3Unread6.Checked, My.Forms.Settings.txtPop3Incoming6.Text, My.Forms.Settings.chckPop3SaveEmails6.Checked, My.Forms.Settings.txtSMTPUsername6.Text, My.Forms.Settings.txtSMTPPassword6.Text, My.Forms.Settings.txtSMTPServer6.Text, My.Forms.Settings.txtSMTPPort6.Text, My.Forms.Settings.chckPop3DeleteMessage6.Checked)
+            checkthemail(Settings.txtpop3UserName6.Text, Settings.txtpop3Password6.Text, Settings.txtpop3Server6.Text, Settings.txtpop3Port6.Text, Settings.chckPop3ForwardMessage6.Checked, Settings.txtPop3ForwardEmail6.Text, Settings.chckPop3Unread6.Checked, Settings.txtPop3Incoming6.Text, Settings.chckPop3SaveEmails6.Checked, Settings.txtSMTPUsername6.Text, Settings.txtSMTPPassword6.Text, Settings.txtSMTPServer6.Text, Settings.txtSMTPPort6.Text, Settings.chckPop3DeleteMessage6.Checked)
 
         Catch ex As Exception
 
@@ -416,7 +416,7 @@ Partial Public Class Form1
 
         pop3Timer6.Enabled = True
 
-        setinterval(pop3Timer6, My.Forms.Settings.txtPop3Seconds6.Text)
+        setinterval(pop3Timer6, Settings.txtPop3Seconds6.Text)
 
         enablebuttons()
 
@@ -439,7 +439,7 @@ Partial Public Class Form1
 
             ' Forwarding for mailbox 7 uses SMTP account 7's settings, the same account Sendmail7
             ' sends from.
-            checkthemail(My.Forms.Settings.txtpop3UserName7.Text, My.Forms.Settings.txtpop3Password7.Text, My.Forms.Settings.txtpop3Server7.Text, My.Forms.Settings.txtpop3Port7.Text, My.Forms.Settings.chckPop3ForwardMessage7.Checked, My.Forms.Settings.txtPop3ForwardEmail7.Text, My.Forms.Settings.chckPop3Unread7.Checked, My.Forms.Settings.txtPop3Incoming7.Text, My.Forms.Settings.chckPop3SaveEmails7.Checked, My.Forms.Settings.txtSMTPUsername7.Text, My.Forms.Settings.txtSMTPPassword7.Text, My.Forms.Settings.txtSMTPServer7.Text, My.Forms.Settings.txtSMTPPort7.Text, My.Forms.Settings.chckPop3DeleteMessage7.Checked)
+            checkthemail(Settings.txtpop3UserName7.Text, Settings.txtpop3Password7.Text, Settings.txtpop3Server7.Text, Settings.txtpop3Port7.Text, Settings.chckPop3ForwardMessage7.Checked, Settings.txtPop3ForwardEmail7.Text, Settings.chckPop3Unread7.Checked, Settings.txtPop3Incoming7.Text, Settings.chckPop3SaveEmails7.Checked, Settings.txtSMTPUsername7.Text, Settings.txtSMTPPassword7.Text, Settings.txtSMTPServer7.Text, Settings.txtSMTPPort7.Text, Settings.chckPop3DeleteMessage7.Checked)
 
         Catch ex As Exception
 
@@ -454,7 +454,7 @@ Partial Public Class Form1
 
         pop3Timer7.Enabled = True
 
-        setinterval(pop3Timer7, My.Forms.Settings.txtPop3Seconds7.Text)
+        setinterval(pop3Timer7, Settings.txtPop3Seconds7.Text)
 
         enablebuttons()
 
@@ -477,7 +477,7 @@ Partial Public Class Form1
 
             ' Forwarding for mailbox 8 uses SMTP account 8's settings, the same account Sendmail8
             ' sends from.
-            checkthemail(My.Forms.Settings.txtpop3UserName8.Text, My.Forms.Settings.txtpop3Password8.Text, My.Forms.Settings.txtpop3Server8.Text, My.Forms.Settings.txtpop3Port8.Text, My.Forms.Settings.chckPop3ForwardMessage8.Checked, My.Forms.Settings.txtPop3ForwardEmail8.Text, My.Forms.Settings.chckPop3Unread8.Checked, My.Forms.Settings.txtPop3Incoming8.Text, My.Forms.Settings.chckPop3SaveEmails8.Checked, My.Forms.Settings.txtSMTPUsername8.Text, My.Forms.Settings.txtSMTPPassword8.Text, My.Forms.Settings.txtSMTPServer8.Text, My.Forms.Settings.txtSMTPPort8.Text, My.Forms.Settings.chckPop3DeleteMessage8.Checked)
+            checkthemail(Settings.txtpop3UserName8.Text, Settings.txtpop3Password8.Text, Settings.txtpop3Server8.Text, Settings.txtpop3Port8.Text, Settings.chckPop3ForwardMessage8.Checked, Settings.txtPop3ForwardEmail8.Text, Settings.chckPop3Unread8.Checked, Settings.txtPop3Incoming8.Text, Settings.chckPop3SaveEmails8.Checked, Settings.txtSMTPUsername8.Text, Settings.txtSMTPPassword8.Text, Settings.txtSMTPServer8.Text, Settings.txtSMTPPort8.Text, Settings.chckPop3DeleteMessage8.Checked)
 
         Catch ex As Exception
 
@@ -492,7 +492,7 @@ Partial Public Class Form1
 
         pop3Timer8.Enabled = True
 
-        setinterval(pop3Timer8, My.Forms.Settings.txtPop3Seconds8.Text)
+        setinterval(pop3Timer8, Settings.txtPop3Seconds8.Text)
 
         enablebuttons()
 
@@ -515,7 +515,7 @@ Partial Public Class Form1
 
             ' Forwarding for mailbox 9 uses SMTP account 9's settings, the same account Sendmail9
             ' sends from.
-            checkthemail(My.Forms.Settings.txtpop3UserName9.Text, My.Forms.Settings.txtpop3Password9.Text, My.Forms.Settings.txtpop3Server9.Text, My.Forms.Settings.txtpop3Port9.Text, My.Forms.Settings.chckPop3ForwardMessage9.Checked, My.Forms.Settings.txtPop3ForwardEmail9.Text, My.Forms.Settings.chckPop3Unread9.Checked, My.Forms.Settings.txtPop3Incoming9.Text, My.Forms.Settings.chckPop3SaveEmails9.Checked, My.Forms.Settings.txtSMTPUsername9.Text, My.Forms.Settings.txtSMTPPassword9.Text, My.Forms.Settings.txtSMTPServer9.Text, My.Forms.Settings.txtSMTPPort9.Text, My.Forms.Settings.chckPop3DeleteMessage9.Checked)
+            checkthemail(Settings.txtpop3UserName9.Text, Settings.txtpop3Password9.Text, Settings.txtpop3Server9.Text, Settings.txtpop3Port9.Text, Settings.chckPop3ForwardMessage9.Checked, Settings.txtPop3ForwardEmail9.Text, Settings.chckPop3Unread9.Checked, Settings.txtPop3Incoming9.Text, Settings.chckPop3SaveEmails9.Checked, Settings.txtSMTPUsername9.Text, Settings.txtSMTPPassword9.Text, Settings.txtSMTPServer9.Text, Settings.txtSMTPPort9.Text, Settings.chckPop3DeleteMessage9.Checked)
 
         Catch ex As Exception
 
@@ -530,7 +530,7 @@ Partial Public Class Form1
 
         pop3Timer9.Enabled = True
 
-        setinterval(pop3Timer9, My.Forms.Settings.txtPop3Seconds9.Text)
+        setinterval(pop3Timer9, Settings.txtPop3Seconds9.Text)
 
         enablebuttons()
 

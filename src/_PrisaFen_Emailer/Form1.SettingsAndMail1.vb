@@ -285,10 +285,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles btnManualReceive. It polls, one after another, only the POP3
-    ''' accounts whose enabled box is ticked in Settings.
+    ''' Polls, one after another, only the POP3 accounts whose enabled box is ticked in Settings.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManualReceive.Click
+    Private Sub btnManualReceive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManualReceive.Click
         With Settings
             If .chckPop3Enabled.Checked = True Then checkmail()
             If .chckPop3Enabled2.Checked = True Then checkmail2()
@@ -318,8 +317,8 @@ Partial Public Class Form1
             txtstring.Refresh()
             txtstring.SelectionStart = txtstring.Text.Length
             txtstring.ScrollToCaret()
-            ' Forwarding and saving use the first SMTP account's credentials, whichever POP3
-            ' account is being checked.
+            ' Forwarding uses SMTP account 1's settings, as each POP3 account forwards through the
+            ' SMTP account of its own number.
             checkthemail(Settings.txtpop3UserName.Text, Settings.txtpop3Password.Text, Settings.txtpop3Server.Text, Settings.txtpop3Port.Text, Settings.chckPop3ForwardMessage.Checked, Settings.txtPop3ForwardEmail.Text, Settings.chckPop3Unread.Checked, Settings.txtPop3Incoming.Text, Settings.chckPop3SaveEmails.Checked, Settings.txtSMTPUsername.Text, Settings.txtSMTPPassword.Text, Settings.txtSMTPServer.Text, Settings.txtSMTPPort.Text, Settings.chckPop3DeleteMessage.Checked)
         Catch ex As Exception
             ' Failures are only appended to the log. The timer is still re-armed and the buttons

@@ -186,9 +186,9 @@ Partial Public Class Form1
     ' Manual Send/Receive: the Manual Email Send, Manual Email Receive, Manual FTP and Manual SMS
     ' buttons' work, one after the other, each for its enabled accounts.
     Private Sub checkall()
-        Button2_Click(btnManualSend, EventArgs.Empty)
-        Button1_Click(btnManualReceive, EventArgs.Empty)
-        Button3_Click(btnManualFTP, EventArgs.Empty)
+        btnManualSend_Click(btnManualSend, EventArgs.Empty)
+        btnManualReceive_Click(btnManualReceive, EventArgs.Empty)
+        btnManualFTP_Click(btnManualFTP, EventArgs.Empty)
         btnManualSMS_Click(btnManualSMS, EventArgs.Empty)
     End Sub
 
