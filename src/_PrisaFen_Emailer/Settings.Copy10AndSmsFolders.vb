@@ -37,27 +37,26 @@ Partial Public Class Settings
         ' Without this line the dialog would start wherever another channel's pick last left it.
         ' An empty box leaves the starting point to the dialog's own root folder.
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing.Text
-        ' ShowDialog returns a DialogResult, and its ToString yields the member name, so "OK"
-        ' matches DialogResult.OK exactly. Any other result, such as Cancel, matches no case and
-        ' leaves the box unchanged. Only a confirmed pick ever touches the text.
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
+        ' Any result other than DialogResult.OK, such as Cancel, matches no case and leaves the
+        ' box unchanged. Only a confirmed pick ever touches the text.
+        Select Case fbdSMSOutgoing.ShowDialog()
             ' The value written back is the folder the user confirmed, replacing whatever path the
             ' box held before.
-            Case "OK" : txtSMSOutgoing.Text = fbdSMSOutgoing.SelectedPath
+            Case DialogResult.OK : txtSMSOutgoing.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError.Click
         fbdSMSError.SelectedPath = txtSMSError.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
@@ -68,190 +67,190 @@ Partial Public Class Settings
     ''' </summary>
     Private Sub btnSMSOutgoing_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing2.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing2.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing2.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing2.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError2.Click
         fbdSMSError.SelectedPath = txtSMSError2.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError2.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError2.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming2.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming2.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming2.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming2.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSOutgoing_Click3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing3.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing3.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing3.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing3.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError3.Click
         fbdSMSError.SelectedPath = txtSMSError3.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError3.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError3.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming3.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming3.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming3.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming3.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSOutgoing_Click4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing4.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing4.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing4.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing4.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError4.Click
         fbdSMSError.SelectedPath = txtSMSError4.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError4.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError4.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming4.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming4.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming4.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming4.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSOutgoing_Click5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing5.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing5.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing5.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing5.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError5.Click
         fbdSMSError.SelectedPath = txtSMSError5.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError5.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError5.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming5.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming5.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming5.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming5.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSOutgoing_Click6(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing6.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing6.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing6.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing6.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click6(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError6.Click
         fbdSMSError.SelectedPath = txtSMSError6.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError6.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError6.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click6(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming6.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming6.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming6.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming6.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSOutgoing_Click7(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing7.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing7.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing7.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing7.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click7(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError7.Click
         fbdSMSError.SelectedPath = txtSMSError7.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError7.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError7.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click7(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming7.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming7.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming7.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming7.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSOutgoing_Click8(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing8.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing8.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing8.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing8.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click8(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError8.Click
         fbdSMSError.SelectedPath = txtSMSError8.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError8.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError8.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click8(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming8.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming8.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming8.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming8.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSOutgoing_Click9(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing9.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing9.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing9.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing9.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click9(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError9.Click
         fbdSMSError.SelectedPath = txtSMSError9.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError9.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError9.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click9(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming9.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming9.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming9.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming9.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSOutgoing_Click10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSOutgoing10.Click
         fbdSMSOutgoing.SelectedPath = txtSMSOutgoing10.Text
-        Select Case fbdSMSOutgoing.ShowDialog().ToString
-            Case "OK" : txtSMSOutgoing10.Text = fbdSMSOutgoing.SelectedPath
+        Select Case fbdSMSOutgoing.ShowDialog()
+            Case DialogResult.OK : txtSMSOutgoing10.Text = fbdSMSOutgoing.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSError_Click10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSError10.Click
         fbdSMSError.SelectedPath = txtSMSError10.Text
-        Select Case fbdSMSError.ShowDialog().ToString
-            Case "OK" : txtSMSError10.Text = fbdSMSError.SelectedPath
+        Select Case fbdSMSError.ShowDialog()
+            Case DialogResult.OK : txtSMSError10.Text = fbdSMSError.SelectedPath
         End Select
     End Sub
 
     Private Sub btnSMSIncoming_Click10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMSIncoming10.Click
         fbdSMSIncoming.SelectedPath = txtSMSIncoming10.Text
-        Select Case fbdSMSIncoming.ShowDialog().ToString
-            Case "OK" : txtSMSIncoming10.Text = fbdSMSIncoming.SelectedPath
+        Select Case fbdSMSIncoming.ShowDialog()
+            Case DialogResult.OK : txtSMSIncoming10.Text = fbdSMSIncoming.SelectedPath
         End Select
     End Sub
 

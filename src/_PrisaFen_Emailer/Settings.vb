@@ -3,36 +3,31 @@ Partial Public Class Settings
     Inherits System.Windows.Forms.Form
 
     Private Sub btnIncoming_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
@@ -50,13 +45,11 @@ Partial Public Class Settings
     Private Sub btnIncoming_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming.Click
         ' An empty box leaves no folder preselected when the dialog opens.
         fbdIncoming.SelectedPath = txtPop3Incoming.Text
-        ' ShowDialog returns a DialogResult, and ToString gives its member name, so only
-        ' DialogResult.OK produces "OK". Cancel or closing the window gives another name, and the
-        ' box keeps its old text.
-        Dim result As String = fbdIncoming.ShowDialog.ToString
+        ' Only DialogResult.OK writes the folder back. Cancel or closing the window leaves the box
+        ' with its old text.
         ' After a cancel, SelectedPath still holds this box's text. That is harmless because the
         ' next button reseeds it before showing.
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming.Text = fbdIncoming.SelectedPath
         End If
     End Sub
@@ -65,72 +58,63 @@ Partial Public Class Settings
         ' This is the same fbdIncoming instance that profile 1's button uses. Reseeding here
         ' replaces whatever path an earlier profile left in it.
         fbdIncoming.SelectedPath = txtPop3Incoming2.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming2.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnIncoming3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming3.Click
         fbdIncoming.SelectedPath = txtPop3Incoming3.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming3.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnIncoming4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming4.Click
         fbdIncoming.SelectedPath = txtPop3Incoming4.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming4.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnIncoming5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming5.Click
         fbdIncoming.SelectedPath = txtPop3Incoming5.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming5.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnIncoming6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming6.Click
         fbdIncoming.SelectedPath = txtPop3Incoming6.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming6.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnIncoming7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming7.Click
         fbdIncoming.SelectedPath = txtPop3Incoming7.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming7.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnIncoming8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming8.Click
         fbdIncoming.SelectedPath = txtPop3Incoming8.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming8.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnIncoming9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming9.Click
         fbdIncoming.SelectedPath = txtPop3Incoming9.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming9.Text = fbdIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnIncoming10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncoming10.Click
         fbdIncoming.SelectedPath = txtPop3Incoming10.Text
-        Dim result As String = fbdIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdIncoming.ShowDialog() = DialogResult.OK Then
             txtPop3Incoming10.Text = fbdIncoming.SelectedPath
         End If
     End Sub
@@ -141,80 +125,70 @@ Partial Public Class Settings
     ''' </summary>
     Private Sub btnFBDOutgoing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing2.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing2.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing2.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing3.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing3.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing3.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing4.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing4.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing4.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing5.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing5.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing5.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing6.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing6.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing6.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing7.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing7.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing7.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing8.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing8.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing8.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing9.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing9.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing9.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDOutgoing10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDOutgoing10.Click
         fbdOutgoing.SelectedPath = txtSMTPOutgoing10.Text
-        Dim result As String = fbdOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdOutgoing.ShowDialog() = DialogResult.OK Then
             txtSMTPOutgoing10.Text = fbdOutgoing.SelectedPath
         End If
     End Sub
@@ -225,80 +199,70 @@ Partial Public Class Settings
     ''' </summary>
     Private Sub btnFBDError_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError.Click
         fbdError.SelectedPath = txtSMTPError.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError2.Click
         fbdError.SelectedPath = txtSMTPError2.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError2.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError3.Click
         fbdError.SelectedPath = txtSMTPError3.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError3.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError4.Click
         fbdError.SelectedPath = txtSMTPError4.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError4.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError5.Click
         fbdError.SelectedPath = txtSMTPError5.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError5.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError6.Click
         fbdError.SelectedPath = txtSMTPError6.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError6.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError7.Click
         fbdError.SelectedPath = txtSMTPError7.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError7.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError8.Click
         fbdError.SelectedPath = txtSMTPError8.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError8.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError9.Click
         fbdError.SelectedPath = txtSMTPError9.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError9.Text = fbdError.SelectedPath
         End If
     End Sub
 
     Private Sub btnFBDError10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFBDError10.Click
         fbdError.SelectedPath = txtSMTPError10.Text
-        Dim result As String = fbdError.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdError.ShowDialog() = DialogResult.OK Then
             txtSMTPError10.Text = fbdError.SelectedPath
         End If
     End Sub
@@ -309,80 +273,70 @@ Partial Public Class Settings
     ''' </summary>
     Private Sub btnFTPOutgoing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing2.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing2.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing2.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing3.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing3.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing3.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing4.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing4.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing4.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing5.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing5.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing5.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing6.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing6.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing6.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing7.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing7.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing7.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing8.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing8.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing8.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing9.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing9.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing9.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPOutgoing10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPOutgoing10.Click
         fbdFTPOutgoing.SelectedPath = txtFTPOutgoing10.Text
-        Dim result As String = fbdFTPOutgoing.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPOutgoing.ShowDialog() = DialogResult.OK Then
             txtFTPOutgoing10.Text = fbdFTPOutgoing.SelectedPath
         End If
     End Sub
@@ -393,83 +347,70 @@ Partial Public Class Settings
     ''' </summary>
     Private Sub btnFTPIncoming_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPIncoming2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming2.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming2.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming2.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPIncoming3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming3.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming3.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming3.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this method is wired to btnFTPIncoming4 and serves profile 4 only.
-    ''' </summary>
-    Private Sub btnFTPIncoming_Click4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming4.Click
+    Private Sub btnFTPIncoming4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming4.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming4.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming4.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPIncoming5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming5.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming5.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming5.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPIncoming6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming6.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming6.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming6.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPIncoming7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming7.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming7.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming7.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPIncoming8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming8.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming8.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming8.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPIncoming9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming9.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming9.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming9.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
 
     Private Sub btnFTPIncoming10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFTPIncoming10.Click
         fbdFTPIncoming.SelectedPath = txtFTPIncoming10.Text
-        Dim result As String = fbdFTPIncoming.ShowDialog.ToString
-        If result = "OK" Then
+        If fbdFTPIncoming.ShowDialog() = DialogResult.OK Then
             txtFTPIncoming10.Text = fbdFTPIncoming.SelectedPath
         End If
     End Sub
