@@ -47,7 +47,7 @@ Public Class FtpTests
         SetUpProfileOne("wrong")
         OpenMainWindow().btnManualFTP.PerformClick()
 
-        Assert.Contains("530", Form.txtstring.Text)
+        Assert.Contains("530", Form.txtLog.Text)
         Assert.Equal({"a.txt"}, Names(Outgoing))
         Assert.Empty(Names(Upload))
         Assert.Equal({"c.txt"}, Names(Download))

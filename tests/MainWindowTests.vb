@@ -12,9 +12,9 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ClearLogEmptiesTheLog()
         OpenMainWindow()
-        Form.txtstring.Text = "something logged" & vbCrLf
+        Form.txtLog.Text = "something logged" & vbCrLf
         Form.btnClearLog.PerformClick()
-        Assert.Equal("", Form.txtstring.Text)
+        Assert.Equal("", Form.txtLog.Text)
     End Sub
 
     <Fact>
@@ -30,6 +30,6 @@ Public Class MainWindowTests
         Setup.chckPop3Enabled.Checked = True
         Setup.txtPop3Seconds.Text = "600"
         OpenMainWindow()
-        Assert.Contains("Checking for email POP3 (1).....", Form.txtstring.Text)
+        Assert.Contains("Checking for email POP3 (1).....", Form.txtLog.Text)
     End Sub
 End Class

@@ -70,7 +70,7 @@ Public Class Pop3Tests
         SetUpAccountOne("wrong")
         OpenMainWindow().btnManualReceive.PerformClick()
 
-        Assert.Contains("-ERR", Form.txtstring.Text)
+        Assert.Contains("-ERR", Form.txtLog.Text)
         Assert.Empty(Names(Incoming))
         Assert.Equal("0", Form.txtFilesImported.Text)
     End Sub

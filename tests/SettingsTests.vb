@@ -46,6 +46,6 @@ Public Class SettingsTests
         Setup.btnSave.PerformClick()
         My.MyProject.Forms.Settings = Nothing
         OpenMainWindow()
-        Assert.Contains("Checking for email POP3 (1).....", Form.txtstring.Text)
+        Assert.Contains("Checking for email POP3 (1).....", Form.txtLog.Text)
     End Sub
 End Class

@@ -68,7 +68,7 @@ Public Class SmsTests
         OpenMainWindow().btnManualSMS.PerformClick()
 
         Assert.Equal({"a.txt", "b.txt"}, Names(Errors))
-        Assert.Contains("ERROR", Form.txtstring.Text)
+        Assert.Contains("ERROR", Form.txtLog.Text)
         Assert.Empty(Names(Outgoing))
         Assert.False(File.Exists(Outbox))
         Assert.Equal("0", Form.txtSMSFilesExported.Text)

@@ -34,7 +34,7 @@ Public Class SmtpTests
         Assert.Equal("0", Form.txtFilesNotExported.Text)
         Assert.Equal({"one.txt", "two.txt"}, Names(Path.Combine(Outgoing, Date.Today.ToString("yyyy-MM-dd"))))
         Assert.Empty(Names(Outgoing))
-        Assert.Contains("SMTP (1)", Form.txtstring.Text)
+        Assert.Contains("SMTP (1)", Form.txtLog.Text)
     End Sub
 
     <Fact>

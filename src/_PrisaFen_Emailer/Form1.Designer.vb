@@ -25,7 +25,7 @@ Partial Class Form1
         Me.pop3Timer = New System.Windows.Forms.Timer(Me.components)
         Me.smtpTimer = New System.Windows.Forms.Timer(Me.components)
         Me.ftpTimer = New System.Windows.Forms.Timer(Me.components)
-        Me.txtstring = New System.Windows.Forms.TextBox
+        Me.txtLog = New System.Windows.Forms.TextBox
         Me.Label7 = New System.Windows.Forms.Label
         Me.txtFilesNotExported = New System.Windows.Forms.Label
         Me.pop3Timer2 = New System.Windows.Forms.Timer(Me.components)
@@ -203,15 +203,15 @@ Partial Class Form1
         '
         Me.ftpTimer.Enabled = True
         '
-        'txtstring
+        'txtLog
         '
-        Me.txtstring.Location = New System.Drawing.Point(15, 189)
-        Me.txtstring.Multiline = True
-        Me.txtstring.Name = "txtstring"
-        Me.txtstring.ReadOnly = True
-        Me.txtstring.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtstring.Size = New System.Drawing.Size(814, 283)
-        Me.txtstring.TabIndex = 21
+        Me.txtLog.Location = New System.Drawing.Point(15, 189)
+        Me.txtLog.Multiline = True
+        Me.txtLog.Name = "txtLog"
+        Me.txtLog.ReadOnly = True
+        Me.txtLog.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtLog.Size = New System.Drawing.Size(814, 283)
+        Me.txtLog.TabIndex = 21
         '
         'Label7
         '
@@ -491,7 +491,7 @@ Partial Class Form1
         Me.Controls.Add(Me.btnManualSMS)
         Me.Controls.Add(Me.txtFilesNotExported)
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.txtstring)
+        Me.Controls.Add(Me.txtLog)
         Me.Controls.Add(Me.btnManualFTP)
         Me.Controls.Add(Me.btnManualSend)
         Me.Controls.Add(Me.btnManualReceive)
@@ -530,7 +530,7 @@ Partial Class Form1
     Friend WithEvents pop3Timer As System.Windows.Forms.Timer
     Friend WithEvents smtpTimer As System.Windows.Forms.Timer
     Friend WithEvents ftpTimer As System.Windows.Forms.Timer
-    Friend WithEvents txtstring As System.Windows.Forms.TextBox
+    Friend WithEvents txtLog As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents txtFilesNotExported As System.Windows.Forms.Label
     Friend WithEvents pop3Timer2 As System.Windows.Forms.Timer

@@ -62,13 +62,13 @@ Partial Public Class Form1
                 Try
 
                     'debug text
-                    txtstring.Text = txtstring.Text + file.Filename + vbCrLf
+                    txtLog.Text = txtLog.Text + file.Filename + vbCrLf
 
                     ' Refresh repaints the box straight away, so each name shows while the loop is
                     ' still running rather than only when it ends.
-                    txtstring.Refresh()
-                    txtstring.SelectionStart = txtstring.Text.Length
-                    txtstring.ScrollToCaret()
+                    txtLog.Refresh()
+                    txtLog.SelectionStart = txtLog.Text.Length
+                    txtLog.ScrollToCaret()
 
                     Dim localpath As String = thisincomingdirectory & ftpplus & file.Filename
                     ' The file name comes from the server listing, so it is checked before
@@ -80,11 +80,11 @@ Partial Public Class Form1
                     End If
 
                     client.Download(file.FullName, localpath, True)
-                    txtstring.Text = txtstring.Text + file.Filename + "Downloaded " + vbCrLf
+                    txtLog.Text = txtLog.Text + file.Filename + "Downloaded " + vbCrLf
 
-                    txtstring.Refresh()
-                    txtstring.SelectionStart = txtstring.Text.Length
-                    txtstring.ScrollToCaret()
+                    txtLog.Refresh()
+                    txtLog.SelectionStart = txtLog.Text.Length
+                    txtLog.ScrollToCaret()
                     txtLastChecked.Text = DateTime.Now.ToString
                     ' Counted only after Download returned without throwing. The label must hold
                     ' an integer. If CInt throws, the Catch runs and the delete below is skipped,
@@ -95,14 +95,14 @@ Partial Public Class Form1
                     ' file whose download fails stays on the server for the next poll.
                     If thisdeletefiles = True Then
                         client.FtpDelete(file.FullName)
-                        txtstring.Text = txtstring.Text + file.Filename + "Deleted " + vbCrLf
+                        txtLog.Text = txtLog.Text + file.Filename + "Deleted " + vbCrLf
                     End If
 
                 Catch ex As Exception
-                    txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                    txtstring.Refresh()
-                    txtstring.SelectionStart = txtstring.Text.Length
-                    txtstring.ScrollToCaret()
+                    txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                    txtLog.Refresh()
+                    txtLog.SelectionStart = txtLog.Text.Length
+                    txtLog.ScrollToCaret()
                 End Try
             Next
 
@@ -112,11 +112,11 @@ Partial Public Class Form1
 
             ' Failures before the loop, such as connecting or listing the directory, end this poll
             ' for the server. They are only logged, so the caller still restores its timer.
-            txtstring.Text = txtstring.Text + ex.Message + vbCrLf
+            txtLog.Text = txtLog.Text + ex.Message + vbCrLf
 
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
         End Try
 
@@ -153,16 +153,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (1)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (1)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername.Text, Settings.txtFTPPassword.Text, Settings.txtFTPServername.Text, Settings.txtFTPPort.Text, Settings.txtFTPIncoming.Text, Settings.txtFTPServerDownload.Text, Settings.chckFTPDeleteIncoming.Checked, Settings.chckFTPBinary.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             ' Buttons are re-enabled before the interval is reset.
             enablebuttons()
@@ -184,16 +184,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer2.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (2)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (2)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername2.Text, Settings.txtFTPPassword2.Text, Settings.txtFTPServername2.Text, Settings.txtFTPPort2.Text, Settings.txtFTPIncoming2.Text, Settings.txtFTPServerDownload2.Text, Settings.chckFTPDeleteIncoming2.Checked, Settings.chckFTPBinary2.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -207,16 +207,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer3.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (3)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (3)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername3.Text, Settings.txtFTPPassword3.Text, Settings.txtFTPServername3.Text, Settings.txtFTPPort3.Text, Settings.txtFTPIncoming3.Text, Settings.txtFTPServerDownload3.Text, Settings.chckFTPDeleteIncoming3.Checked, Settings.chckFTPBinary3.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -230,16 +230,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer4.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (4)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (4)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername4.Text, Settings.txtFTPPassword4.Text, Settings.txtFTPServername4.Text, Settings.txtFTPPort4.Text, Settings.txtFTPIncoming4.Text, Settings.txtFTPServerDownload4.Text, Settings.chckFTPDeleteIncoming4.Checked, Settings.chckFTPBinary4.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -253,16 +253,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer5.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (5)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (5)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername5.Text, Settings.txtFTPPassword5.Text, Settings.txtFTPServername5.Text, Settings.txtFTPPort5.Text, Settings.txtFTPIncoming5.Text, Settings.txtFTPServerDownload5.Text, Settings.chckFTPDeleteIncoming5.Checked, Settings.chckFTPBinary5.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -276,16 +276,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer6.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (6)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (6)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername6.Text, Settings.txtFTPPassword6.Text, Settings.txtFTPServername6.Text, Settings.txtFTPPort6.Text, Settings.txtFTPIncoming6.Text, Settings.txtFTPServerDownload6.Text, Settings.chckFTPDeleteIncoming6.Checked, Settings.chckFTPBinary6.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -299,16 +299,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer7.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (7)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (7)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername7.Text, Settings.txtFTPPassword7.Text, Settings.txtFTPServername7.Text, Settings.txtFTPPort7.Text, Settings.txtFTPIncoming7.Text, Settings.txtFTPServerDownload7.Text, Settings.chckFTPDeleteIncoming7.Checked, Settings.chckFTPBinary7.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -322,16 +322,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer8.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (8)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (8)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername8.Text, Settings.txtFTPPassword8.Text, Settings.txtFTPServername8.Text, Settings.txtFTPPort8.Text, Settings.txtFTPIncoming8.Text, Settings.txtFTPServerDownload8.Text, Settings.chckFTPDeleteIncoming8.Checked, Settings.chckFTPBinary8.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -345,16 +345,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer9.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (9)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (9)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername9.Text, Settings.txtFTPPassword9.Text, Settings.txtFTPServername9.Text, Settings.txtFTPPort9.Text, Settings.txtFTPIncoming9.Text, Settings.txtFTPServerDownload9.Text, Settings.chckFTPDeleteIncoming9.Checked, Settings.chckFTPBinary9.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -368,16 +368,16 @@ Partial Public Class Form1
                 disablebuttons()
                 'stop the timer being enabled while we process the imports - ie make it silly big
                 ftpTimer10.Interval = 10000000
-                txtstring.Text = txtstring.Text + "Receiving FTP Files (10)....." + vbCrLf
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + "Receiving FTP Files (10)....." + vbCrLf
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
 
                 receivetheftp(Settings.txtFTPUsername10.Text, Settings.txtFTPPassword10.Text, Settings.txtFTPServername10.Text, Settings.txtFTPPort10.Text, Settings.txtFTPIncoming10.Text, Settings.txtFTPServerDownload10.Text, Settings.chckFTPDeleteIncoming10.Checked, Settings.chckFTPBinary10.Checked)
             Catch ex As Exception
-                txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
             enablebuttons()
             'reset timer back to originaly chosen interval
@@ -399,10 +399,10 @@ Partial Public Class Form1
             sendthemail(Settings.txtSMTPOutgoing2.Text, Settings.txtSMTPError2.Text, Settings.txtSMTPUsername2.Text, Settings.txtSMTPPassword2.Text, Settings.txtSMTPServer2.Text, Settings.txtSMTPPort2.Text, Settings.chckSMTPDeleteFile2.Checked, Settings.chckSMTPSaveEmails2.Checked, "2")
 
         Catch ex As Exception
-            txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
         End Try
         ' The interval is restored after the Try. A non-numeric, zero or overflowing seconds value
@@ -426,10 +426,10 @@ Partial Public Class Form1
             sendthemail(Settings.txtSMTPOutgoing3.Text, Settings.txtSMTPError3.Text, Settings.txtSMTPUsername3.Text, Settings.txtSMTPPassword3.Text, Settings.txtSMTPServer3.Text, Settings.txtSMTPPort3.Text, Settings.chckSMTPDeleteFile3.Checked, Settings.chckSMTPSaveEmails3.Checked, "3")
 
         Catch ex As Exception
-            txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
         End Try
         smtpTimer3.Enabled = True
@@ -450,10 +450,10 @@ Partial Public Class Form1
             sendthemail(Settings.txtSMTPOutgoing4.Text, Settings.txtSMTPError4.Text, Settings.txtSMTPUsername4.Text, Settings.txtSMTPPassword4.Text, Settings.txtSMTPServer4.Text, Settings.txtSMTPPort4.Text, Settings.chckSMTPDeleteFile4.Checked, Settings.chckSMTPSaveEmails4.Checked, "4")
 
         Catch ex As Exception
-            txtstring.Text = txtstring.Text + ex.Message + vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text + ex.Message + vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
         End Try
         smtpTimer4.Enabled = True

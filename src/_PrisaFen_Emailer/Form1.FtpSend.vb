@@ -67,10 +67,10 @@ Partial Public Class Form1
             Try
                 ' The loop blocks the message loop, so Refresh is what makes the log repaint
                 ' between files.
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
-                txtstring.Text = txtstring.Text & afile.FullName & vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
+                txtLog.Text = txtLog.Text & afile.FullName & vbCrLf
                 ' A new client is built for every file, so one file's connection state never
                 ' carries over to the next.
                 Dim ftp As New Utilities.FTP.FTPclient(thisserver & ":" & thisport, thisusername, thispassword)
@@ -88,18 +88,18 @@ Partial Public Class Form1
                 ' For example "/out/" plus a.txt gives "/out/a.txt", "/out" gives "/out/a.txt",
                 ' and an empty directory gives just "a.txt".
                 ftp.Upload(afile.FullName, thisuploaddirectory & separator & afile.Name)
-                txtstring.Text = txtstring.Text & "File : " & afile.FullName & " Uploaded" & vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text & "File : " & afile.FullName & " Uploaded" & vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
                 ' The delete is reached only after Upload returns without throwing, so a file that
                 ' failed to upload stays in the outgoing folder.
                 If thisdeletefiles = True Then
                     File.Delete(afile.FullName)
-                    txtstring.Text = txtstring.Text & "File : " & afile.FullName & " Deleted" & vbCrLf
-                    txtstring.Refresh()
-                    txtstring.SelectionStart = txtstring.Text.Length
-                    txtstring.ScrollToCaret()
+                    txtLog.Text = txtLog.Text & "File : " & afile.FullName & " Deleted" & vbCrLf
+                    txtLog.Refresh()
+                    txtLog.SelectionStart = txtLog.Text.Length
+                    txtLog.ScrollToCaret()
                 End If
                 ' The time and the count change only for a file whose upload (and delete, if set)
                 ' finished. A run with no files or only failures leaves both unchanged.
@@ -107,14 +107,14 @@ Partial Public Class Form1
                 ' The count is kept only in the label text. If that text is not numeric, CInt
                 ' throws after the file has already been sent, and the error is only logged.
                 txtFTPFilesExported.Text = CInt(txtFTPFilesExported.Text) + 1
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             Catch ex As Exception
-                txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-                txtstring.Refresh()
-                txtstring.SelectionStart = txtstring.Text.Length
-                txtstring.ScrollToCaret()
+                txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+                txtLog.Refresh()
+                txtLog.SelectionStart = txtLog.Text.Length
+                txtLog.ScrollToCaret()
             End Try
         Next
     End Sub
@@ -131,15 +131,15 @@ Partial Public Class Form1
             ' this timer does not tick again during the send, even while the modal prompt is
             ' pumping messages.
             ftpTimer.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (1)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (1)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername.Text, Settings.txtFTPPassword.Text, Settings.txtFTPServername.Text, Settings.txtFTPPort.Text, Settings.txtFTPOutgoing.Text, Settings.txtFTPServerUpload.Text, Settings.chckFTPDeleteOutgoing.Checked, Settings.chckFTPBinary.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         ' This sits outside the Try so that buttons come back after both a normal end and a caught
         ' error.
@@ -160,15 +160,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer2.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (2)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (2)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername2.Text, Settings.txtFTPPassword2.Text, Settings.txtFTPServername2.Text, Settings.txtFTPPort2.Text, Settings.txtFTPOutgoing2.Text, Settings.txtFTPServerUpload2.Text, Settings.chckFTPDeleteOutgoing2.Checked, Settings.chckFTPBinary2.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer2.Enabled = True
@@ -182,15 +182,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer3.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (3)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (3)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername3.Text, Settings.txtFTPPassword3.Text, Settings.txtFTPServername3.Text, Settings.txtFTPPort3.Text, Settings.txtFTPOutgoing3.Text, Settings.txtFTPServerUpload3.Text, Settings.chckFTPDeleteOutgoing3.Checked, Settings.chckFTPBinary3.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer3.Enabled = True
@@ -204,15 +204,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer4.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (4)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (4)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername4.Text, Settings.txtFTPPassword4.Text, Settings.txtFTPServername4.Text, Settings.txtFTPPort4.Text, Settings.txtFTPOutgoing4.Text, Settings.txtFTPServerUpload4.Text, Settings.chckFTPDeleteOutgoing4.Checked, Settings.chckFTPBinary4.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer4.Enabled = True
@@ -226,15 +226,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer5.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (5)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (5)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername5.Text, Settings.txtFTPPassword5.Text, Settings.txtFTPServername5.Text, Settings.txtFTPPort5.Text, Settings.txtFTPOutgoing5.Text, Settings.txtFTPServerUpload5.Text, Settings.chckFTPDeleteOutgoing5.Checked, Settings.chckFTPBinary5.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer5.Enabled = True
@@ -248,15 +248,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer6.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (6)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (6)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername6.Text, Settings.txtFTPPassword6.Text, Settings.txtFTPServername6.Text, Settings.txtFTPPort6.Text, Settings.txtFTPOutgoing6.Text, Settings.txtFTPServerUpload6.Text, Settings.chckFTPDeleteOutgoing6.Checked, Settings.chckFTPBinary6.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer6.Enabled = True
@@ -270,15 +270,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer7.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (7)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (7)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername7.Text, Settings.txtFTPPassword7.Text, Settings.txtFTPServername7.Text, Settings.txtFTPPort7.Text, Settings.txtFTPOutgoing7.Text, Settings.txtFTPServerUpload7.Text, Settings.chckFTPDeleteOutgoing7.Checked, Settings.chckFTPBinary7.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer7.Enabled = True
@@ -292,15 +292,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer8.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (8)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (8)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername8.Text, Settings.txtFTPPassword8.Text, Settings.txtFTPServername8.Text, Settings.txtFTPPort8.Text, Settings.txtFTPOutgoing8.Text, Settings.txtFTPServerUpload8.Text, Settings.chckFTPDeleteOutgoing8.Checked, Settings.chckFTPBinary8.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer8.Enabled = True
@@ -314,15 +314,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer9.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (9)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (9)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername9.Text, Settings.txtFTPPassword9.Text, Settings.txtFTPServername9.Text, Settings.txtFTPPort9.Text, Settings.txtFTPOutgoing9.Text, Settings.txtFTPServerUpload9.Text, Settings.chckFTPDeleteOutgoing9.Checked, Settings.chckFTPBinary9.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer9.Enabled = True
@@ -336,15 +336,15 @@ Partial Public Class Form1
         Try
             disablebuttons()
             ftpTimer10.Interval = 10000000
-            txtstring.Text = txtstring.Text & "Sending FTP Files (10)....." & vbCrLf
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Sending FTP Files (10)....." & vbCrLf
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             sendtheftp(Settings.txtFTPUsername10.Text, Settings.txtFTPPassword10.Text, Settings.txtFTPServername10.Text, Settings.txtFTPPort10.Text, Settings.txtFTPOutgoing10.Text, Settings.txtFTPServerUpload10.Text, Settings.chckFTPDeleteOutgoing10.Checked, Settings.chckFTPBinary10.Checked)
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message & vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message & vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         enablebuttons()
         ftpTimer10.Enabled = True

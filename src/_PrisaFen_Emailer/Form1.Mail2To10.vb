@@ -32,14 +32,14 @@ Partial Public Class Form1
 
             ' Exceptions are only logged, never rethrown, so one failing account still gets its
             ' timer rearmed below.
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
             ' Repaints now because the UI thread stays busy until this method returns.
-            txtstring.Refresh()
+            txtLog.Refresh()
 
             ' Moving the caret to the end and scrolling keeps the newest log line in view.
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -75,12 +75,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -108,12 +108,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -140,12 +140,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -172,12 +172,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -204,12 +204,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -240,12 +240,12 @@ Partial Public Class Form1
 
             ' Logged before connecting, so an error that follows in the log can be tied to this
             ' mailbox.
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (2)....." & vbNewLine
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (2)....." & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
             ' Forwarding uses the SMTP username, password, server and port with the same number as
             ' this POP3 box, so POP3 account N depends on SMTP account N's settings.
@@ -253,12 +253,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -280,24 +280,24 @@ Partial Public Class Form1
 
             pop3Timer3.Interval = 1000000000
 
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (3)....." & vbNewLine
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (3)....." & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
             ' Forwarding for mailbox 3 uses SMTP account 3's settings.
             checkthemail(Settings.txtpop3UserName3.Text, Settings.txtpop3Password3.Text, Settings.txtpop3Server3.Text, Settings.txtpop3Port3.Text, Settings.chckPop3ForwardMessage3.Checked, Settings.txtPop3ForwardEmail3.Text, Settings.chckPop3Unread3.Checked, Settings.txtPop3Incoming3.Text, Settings.chckPop3SaveEmails3.Checked, Settings.txtSMTPUsername3.Text, Settings.txtSMTPPassword3.Text, Settings.txtSMTPServer3.Text, Settings.txtSMTPPort3.Text, Settings.chckPop3DeleteMessage3.Checked)
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -317,24 +317,24 @@ Partial Public Class Form1
 
             pop3Timer4.Interval = 1000000000
 
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (4)....." & vbNewLine
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (4)....." & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
             ' Forwarding for mailbox 4 uses SMTP account 4's settings.
             checkthemail(Settings.txtpop3UserName4.Text, Settings.txtpop3Password4.Text, Settings.txtpop3Server4.Text, Settings.txtpop3Port4.Text, Settings.chckPop3ForwardMessage4.Checked, Settings.txtPop3ForwardEmail4.Text, Settings.chckPop3Unread4.Checked, Settings.txtPop3Incoming4.Text, Settings.chckPop3SaveEmails4.Checked, Settings.txtSMTPUsername4.Text, Settings.txtSMTPPassword4.Text, Settings.txtSMTPServer4.Text, Settings.txtSMTPPort4.Text, Settings.chckPop3DeleteMessage4.Checked)
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -354,12 +354,12 @@ Partial Public Class Form1
 
             pop3Timer5.Interval = 1000000000
 
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (5)....." & vbNewLine
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (5)....." & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
             ' Forwarding for mailbox 5 uses SMTP account 5's settings, the same account Sendmail5
             ' sends from.
@@ -367,12 +367,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -392,12 +392,12 @@ Partial Public Class Form1
 
             pop3Timer6.Interval = 1000000000
 
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (6)....." & vbNewLine
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (6)....." & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
             ' Forwarding for mailbox 6 uses SMTP account 6's settings, the same account Sendmail6
             ' sends from.
@@ -405,12 +405,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -430,12 +430,12 @@ Partial Public Class Form1
 
             pop3Timer7.Interval = 1000000000
 
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (7)....." & vbNewLine
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (7)....." & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
             ' Forwarding for mailbox 7 uses SMTP account 7's settings, the same account Sendmail7
             ' sends from.
@@ -443,12 +443,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -468,12 +468,12 @@ Partial Public Class Form1
 
             pop3Timer8.Interval = 1000000000
 
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (8)....." & vbNewLine
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (8)....." & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
             ' Forwarding for mailbox 8 uses SMTP account 8's settings, the same account Sendmail8
             ' sends from.
@@ -481,12 +481,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 
@@ -506,12 +506,12 @@ Partial Public Class Form1
 
             pop3Timer9.Interval = 1000000000
 
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (9)....." & vbNewLine
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (9)....." & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
 
             ' Forwarding for mailbox 9 uses SMTP account 9's settings, the same account Sendmail9
             ' sends from.
@@ -519,12 +519,12 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            txtstring.Text = txtstring.Text & ex.Message & vbNewLine
+            txtLog.Text = txtLog.Text & ex.Message & vbNewLine
 
-            txtstring.Refresh()
+            txtLog.Refresh()
 
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
 

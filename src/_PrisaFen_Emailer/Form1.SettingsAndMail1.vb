@@ -313,20 +313,20 @@ Partial Public Class Form1
             pop3Timer.Interval = 1000000000
             ' Refresh repaints the log straight away, because the mail call that follows holds the
             ' UI thread. Moving the caret to the end and scrolling keeps the newest line in view.
-            txtstring.Text = txtstring.Text & "Checking for email POP3 (1)....." + vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & "Checking for email POP3 (1)....." + vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
             ' Forwarding uses SMTP account 1's settings, as each POP3 account forwards through the
             ' SMTP account of its own number.
             checkthemail(Settings.txtpop3UserName.Text, Settings.txtpop3Password.Text, Settings.txtpop3Server.Text, Settings.txtpop3Port.Text, Settings.chckPop3ForwardMessage.Checked, Settings.txtPop3ForwardEmail.Text, Settings.chckPop3Unread.Checked, Settings.txtPop3Incoming.Text, Settings.chckPop3SaveEmails.Checked, Settings.txtSMTPUsername.Text, Settings.txtSMTPPassword.Text, Settings.txtSMTPServer.Text, Settings.txtSMTPPort.Text, Settings.chckPop3DeleteMessage.Checked)
         Catch ex As Exception
             ' Failures are only appended to the log. The timer is still re-armed and the buttons
             ' re-enabled below, so one bad run does not stop later polling.
-            txtstring.Text = txtstring.Text & ex.Message + vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message + vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
         ' This reads the seconds field again, so an edit made since the dialog closed takes effect
@@ -345,10 +345,10 @@ Partial Public Class Form1
             smtpTimer.Interval = 1000000000
             sendthemail(Settings.txtSMTPOutgoing.Text, Settings.txtSMTPError.Text, Settings.txtSMTPUsername.Text, Settings.txtSMTPPassword.Text, Settings.txtSMTPServer.Text, Settings.txtSMTPPort.Text, Settings.chckSMTPDeleteFile.Checked, Settings.chckSMTPSaveEmails.Checked, "1")
         Catch ex As Exception
-            txtstring.Text = txtstring.Text & ex.Message + vbCrLf
-            txtstring.Refresh()
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.Text = txtLog.Text & ex.Message + vbCrLf
+            txtLog.Refresh()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
         ' The timer is re-armed from txtSMTPSeconds, as above.
         smtpTimer.Enabled = True

@@ -180,7 +180,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnClearLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearLog.Click
-        txtstring.Text = ""
+        txtLog.Text = ""
     End Sub
 
     ' Manual Send/Receive: the Manual Email Send, Manual Email Receive, Manual FTP and Manual SMS

@@ -71,10 +71,10 @@ Partial Public Class Form1
 
     ' Adds a line to the log and keeps it in view while the UI thread is busy.
     Private Sub addtolog(ByVal thistext As String)
-        txtstring.Text = txtstring.Text & thistext & vbCrLf
-        txtstring.Refresh()
-        txtstring.SelectionStart = txtstring.Text.Length
-        txtstring.ScrollToCaret()
+        txtLog.Text = txtLog.Text & thistext & vbCrLf
+        txtLog.Refresh()
+        txtLog.SelectionStart = txtLog.Text.Length
+        txtLog.ScrollToCaret()
     End Sub
 
 End Class

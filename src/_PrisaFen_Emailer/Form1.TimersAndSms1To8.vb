@@ -20,17 +20,17 @@ Partial Public Class Form1
             pop3Timer10.Interval = 1000000000
 
             'Post in the log we are checking the email
-            txtstring.Text = txtstring.Text + "Checking for email POP3 (10)....." + vbNewLine
+            txtLog.Text = txtLog.Text + "Checking for email POP3 (10)....." + vbNewLine
             ' Refresh repaints the log at once. checkthemail is called next from this timer tick
             ' on the UI thread, and without the repaint this line would only appear after that
             ' call returns.
-            txtstring.Refresh()
+            txtLog.Refresh()
 
             'Scroll down to show the last line
-            txtstring.SelectionStart = txtstring.Text.Length
+            txtLog.SelectionStart = txtLog.Text.Length
             ' Placing the caret at the end of the text before ScrollToCaret keeps the newest log
             ' line in view.
-            txtstring.ScrollToCaret()
+            txtLog.ScrollToCaret()
 
             'Call the sub to check the email with the settings entered to the email and settings form
             checkthemail(Settings.txtpop3UserName10.Text, Settings.txtpop3Password10.Text, Settings.txtpop3Server10.Text, Settings.txtpop3Port10.Text, Settings.chckPop3ForwardMessage10.Checked, Settings.txtPop3ForwardEmail10.Text, Settings.chckPop3Unread10.Checked, Settings.txtPop3Incoming10.Text, Settings.chckPop3SaveEmails10.Checked, Settings.txtSMTPUsername10.Text, Settings.txtSMTPPassword10.Text, Settings.txtSMTPServer10.Text, Settings.txtSMTPPort10.Text, Settings.chckPop3DeleteMessage10.Checked)
@@ -39,14 +39,14 @@ Partial Public Class Form1
         Catch ex As Exception
 
             'Post the error to the log
-            txtstring.Text = txtstring.Text + ex.Message + vbNewLine
+            txtLog.Text = txtLog.Text + ex.Message + vbNewLine
             ' Only the exception message is logged. The run then carries on to re-arm the timer
             ' and re-enable the buttons.
-            txtstring.Refresh()
+            txtLog.Refresh()
 
             'Scroll to show the last line in the log
-            txtstring.SelectionStart = txtstring.Text.Length
-            txtstring.ScrollToCaret()
+            txtLog.SelectionStart = txtLog.Text.Length
+            txtLog.ScrollToCaret()
         End Try
 
         'Set the timer to enable and set the time to the interval entered in the settings form
